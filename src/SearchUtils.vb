@@ -1,0 +1,9 @@
+Imports pelnodexModCommon
+
+Public Class SearchUtils
+  Public Shared Sub Search(searchKind As HerbsSearchKind, searchText As String, dataSelectedAction As Action(Of HerbsMedBasisModel))
+    Dim frm As frmHerbsSearch = New frmHerbsSearch(searchKind, searchText, dataSelectedAction)
+    ' Blocks until the dialog closes. The result comes back only through dataSelectedAction.
+    frm.ShowDialog()
+  End Sub
+End Class
