@@ -1,7 +1,7 @@
-Imports cspModels.Cs2002
-Imports cspModels.Cs4700
-Imports cspModCommon
-Imports Models = cspModels.Cs4700
+Imports pelnodexModels.Cs2002
+Imports pelnodexModels.Cs4700
+Imports pelnodexModCommon
+Imports Models = pelnodexModels.Cs4700
 Imports DevExpressLib.ComboBoxEditL.Extensions
 Imports DevExpress.XtraEditors
 

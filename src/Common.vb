@@ -1,5 +1,5 @@
 Option Explicit On
-Imports cspModCommon
+Imports pelnodexModCommon
 
 Public Module Common
     ''' <summary>
@@ -48,7 +48,7 @@ Public Module Common
                                Jinchal As String)
         ' Loaded by reflection at run time; this file lacks Option Strict On, so the late-bound
         ' calls compile.
-        Dim myHira = DllReflection("cspHiraEFormIntf.dll", "clsHiraEFormHerbs")
+        Dim myHira = DllReflection("pelnodexHiraEFormIntf.dll", "clsHiraEFormHerbs")
 
         Dim deptCode As String = ""
         Dim mJinchalDoctor = doctorNameSeek(Jinchal, Ymd, "", deptCode)
@@ -59,7 +59,7 @@ Public Module Common
 
     End Sub
     Friend Function herbsCheckListSubmitCheck(yoyangKiho As String, Jumin As String, Ymd As String) As Boolean
-        Dim myHira = DllReflection("cspHiraEFormIntf.dll", "clsHiraEFormHerbs")
+        Dim myHira = DllReflection("pelnodexHiraEFormIntf.dll", "clsHiraEFormHerbs")
         Return CBool(myHira.herbsCheckListSubmitCheck(yoyangKiho, Jumin, Ymd))
 
     End Function

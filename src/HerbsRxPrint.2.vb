@@ -1,4 +1,4 @@
-Imports cspModComSpread
+Imports pelnodexModComSpread
 
 Partial Public Class HerbsRxPrint
     Inherits System.ComponentModel.Component
@@ -12,11 +12,11 @@ Partial Public Class HerbsRxPrint
     ''' <summary>
     ''' Pages are only appended, so each SetData call adds another full set.
     ''' </summary>
-    Private _pages As New List(Of List(Of cspModCommon.HerbsRxlModel))
+    Private _pages As New List(Of List(Of pelnodexModCommon.HerbsRxlModel))
     ''' <summary>
-    ''' List(Of cspModCommon.HerbsRxlModel)를 인쇄
+    ''' List(Of pelnodexModCommon.HerbsRxlModel)를 인쇄
     ''' </summary>
-    Private Sub InputLinesByRxls(rxls As List(Of cspModCommon.HerbsRxlModel))
+    Private Sub InputLinesByRxls(rxls As List(Of pelnodexModCommon.HerbsRxlModel))
         Dim r첫째약재명칭 As Integer = _editor.GetRow("v한약재명칭")
         Dim r마지막약재명칭 As Integer = r첫째약재명칭 + LINECOUNT - 1
         Dim c한약재명칭 As Integer = _editor.GetCol("v한약재명칭")
@@ -35,12 +35,12 @@ Partial Public Class HerbsRxPrint
 
         row = r첫째약재명칭
         For Each rxl In rxls
-            Dim names = cspModCommon.HerbsMedBasisRepository.GetNames(rxl.Code)
+            Dim names = pelnodexModCommon.HerbsMedBasisRepository.GetNames(rxl.Code)
             '녹용(액.L) 라인에서 "L"을 제거화여 ( ) 안에 비고문자열을 출력하도록 수정함
             '[녹용]L 이 [약재 코드:00260041 명:녹용(액.L)] 표시되는 불편함 때문임
             modComSpread.CellX(Sv, row, c한약재명칭).Value =
                 names.Item2 +
-                If(rxl.Gagam <> "L", String.Format("({0})", cspModCommon.ConvertHerbsUtils.GagamToTextBase(rxl.Gagam)), Nothing)
+                If(rxl.Gagam <> "L", String.Format("({0})", pelnodexModCommon.ConvertHerbsUtils.GagamToTextBase(rxl.Gagam)), Nothing)
 
             modComSpread.CellX(Sv, row, c한약재코드).Value = rxl.Code
             modComSpread.CellX(Sv, row, c원산지).Value = rxl.Origin
@@ -48,7 +48,7 @@ Partial Public Class HerbsRxPrint
         Next
     End Sub
 
-    Sub New(rx As cspModCommon.HerbsRxModel)
+    Sub New(rx As pelnodexModCommon.HerbsRxModel)
 
         ' 디자이너에서 이 호출은 필요합니다.
         InitializeComponent()
@@ -57,16 +57,16 @@ Partial Public Class HerbsRxPrint
         Sv.ColumnHeader.Visible = False
         Sv.RowHeader.Visible = False
         _rx = rx
-        _editor = New cspModComSpread.SheetViewTagEditor(FpSpread1.Sheets(0))
+        _editor = New pelnodexModComSpread.SheetViewTagEditor(FpSpread1.Sheets(0))
         ' This must run after _rx and _editor are set, because AddPages reads _rx.
         SetData(rx)
     End Sub
 
     ''' <summary>
-    ''' cspModCommon.HerbsRxModel으로부터 data를 set
+    ''' pelnodexModCommon.HerbsRxModel으로부터 data를 set
     ''' </summary>
-    Sub SetData(rx As cspModCommon.HerbsRxModel)
-        Dim wj = cspModCommon.WjData.GetModel(rx.Chart, $"wj_csuname, {cspModCommon.modCommon.Decryptsql("wj_jumin", "wj_jumin")}", Nothing, False)
+    Sub SetData(rx As pelnodexModCommon.HerbsRxModel)
+        Dim wj = pelnodexModCommon.WjData.GetModel(rx.Chart, $"wj_csuname, {pelnodexModCommon.modCommon.Decryptsql("wj_jumin", "wj_jumin")}", Nothing, False)
 
         '요양기관기관
         _editor.SetValue("v연번호", $"{rx.Ymd}-{rx.Num:00000}")
@@ -82,7 +82,7 @@ Partial Public Class HerbsRxPrint
         Dim 조제기관기호 As String
         Dim 조제전화번호 As String
         Dim 조제소재지 As String
-        Dim rr As cspVarSetup.clsVarSetup.KwaSuRec = cspModCommon.modCommon.WKSREC(CInt(Val(rx.Saup)))
+        Dim rr As pelnodexVarSetup.clsVarSetup.KwaSuRec = pelnodexModCommon.modCommon.WKSREC(CInt(Val(rx.Saup)))
         _editor.SetValue("v요양기관기호", rx.Yoyangkiho)
         _editor.SetValue("v명칭", rr.SangHo)
         _editor.SetValue("v전화번호", rr.TelNo)
@@ -105,7 +105,7 @@ Partial Public Class HerbsRxPrint
                 조제전화번호 = rr.TelNo
                 조제소재지 = rr.Address
             Case "02"
-                Dim rmm = cspModCommon.HerbsRoomRepository.GetModelByYoyangKiho(rx.Pub_yoyangkiho)
+                Dim rmm = pelnodexModCommon.HerbsRoomRepository.GetModelByYoyangKiho(rx.Pub_yoyangkiho)
                 조제기관명 = rx.Pub_name
                 조제기관기호 = rx.Pub_yoyangkiho
                 조제전화번호 = rmm?.Pub_Tel
@@ -117,7 +117,7 @@ Partial Public Class HerbsRxPrint
         _editor.SetValue("v조제전화번호", 조제전화번호)
         _editor.SetValue("v조제소재지", 조제소재지)
 
-        _editor.SetValue("v기준처방명칭", cspModCommon.HerbsPresRepository.GetName(rx.Code, rx.Ymd))
+        _editor.SetValue("v기준처방명칭", pelnodexModCommon.HerbsPresRepository.GetName(rx.Code, rx.Ymd))
 
         _editor.SetValue("v1회팩수", rx.Pack)
         _editor.SetValue("v1일팩수", "2")

@@ -42,9 +42,9 @@ Partial Public Class HerbsRxPubPrint
     Friend WithEvents FpSpread1_Sheet1 As FarPoint.Win.Spread.SheetView
 
 #Region "var Area"
-    Dim _editor As cspModComSpread.SheetViewTagEditor
-    Private _rx As cspModCommon.HerbsRxModel
-    Private _pages As New List(Of List(Of cspModCommon.HerbsRxlModel))
+    Dim _editor As pelnodexModComSpread.SheetViewTagEditor
+    Private _rx As pelnodexModCommon.HerbsRxModel
+    Private _pages As New List(Of List(Of pelnodexModCommon.HerbsRxlModel))
     Private _jojePrint As Boolean
 
 #End Region

@@ -1,10 +1,10 @@
 Option Explicit On
 Option Strict On
 
-Imports cspModComSpread
-Imports cspModCommon
-Imports cspModels
-Imports cspVarSetup.clsVarSetup
+Imports pelnodexModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModels
+Imports pelnodexVarSetup.clsVarSetup
 Public Class clsHerbs
 
 
@@ -37,7 +37,7 @@ Public Class clsHerbs
         v.Show()
     End Sub
 
-    Public Sub ShowHerbsRx(mUsrR As userRecord, jr As cspCalculateStructure.clsCalculateStructure.jrRecord, resAction As Action(Of HerbsRxModel, HerbsRxModel, String, List(Of String)))
+    Public Sub ShowHerbsRx(mUsrR As userRecord, jr As pelnodexCalculateStructure.clsCalculateStructure.jrRecord, resAction As Action(Of HerbsRxModel, HerbsRxModel, String, List(Of String)))
         Call herbsTableCreate()
         ' Opens the prescription screen with no existing prescriptions passed in.
         ShowHerbsRx(mUsrR, jr, Nothing, resAction)
@@ -53,7 +53,7 @@ Public Class clsHerbs
         frm.ShowDialog()
     End Sub
 
-    Public Sub ShowHerbsRx(mUsrR As userRecord, jr As cspCalculateStructure.clsCalculateStructure.jrRecord, rxs As IEnumerable(Of HerbsRxModel), resAction As Action(Of HerbsRxModel, HerbsRxModel, String, List(Of String)))
+    Public Sub ShowHerbsRx(mUsrR As userRecord, jr As pelnodexCalculateStructure.clsCalculateStructure.jrRecord, rxs As IEnumerable(Of HerbsRxModel), resAction As Action(Of HerbsRxModel, HerbsRxModel, String, List(Of String)))
         Call herbsTableCreate()
         Dim v As New frmHerbsRx
         Dim ctlr = New HerbsRxController(v, mUsrR, jr, rxs, resAction)

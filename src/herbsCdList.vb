@@ -1,10 +1,10 @@
-Imports cspModels
-Imports cspModels.HerbRepository
+Imports pelnodexModels
+Imports pelnodexModels.HerbRepository
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win.Spread.CellType.TextCellType
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Public Class herbsCdList
     Sub New()
 

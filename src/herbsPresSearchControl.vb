@@ -1,6 +1,6 @@
 Imports System.Collections.Generic
-Imports cspModels
-Imports cspModCommon
+Imports pelnodexModels
+Imports pelnodexModCommon
 Imports DevExpressLib.ComboBoxEditL.Extensions
 Imports DevExpress.XtraEditors
 

@@ -1,5 +1,5 @@
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Public Class herbsRxBigupControl
 
     Private ReadOnly Property Sv() As FarPoint.Win.Spread.SheetView

@@ -1,8 +1,8 @@
 Option Explicit On
 Option Strict On
 
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports FarPoint.Win.Spread
 
 Public Class herbsRxHistoryControl
@@ -101,7 +101,7 @@ Public Class herbsRxHistoryControl
     ''' 내원데이터를 기반으로 조회
     ''' </summary>
     ''' <param name="jr"></param>
-    Friend Sub LoadData(jr As cspCalculateStructure.clsCalculateStructure.jrRecord)
+    Friend Sub LoadData(jr As pelnodexCalculateStructure.clsCalculateStructure.jrRecord)
         Dim rxs = HerbsRxRepository.GetModels(jr.Chart)
         LoadData(rxs)
     End Sub
