@@ -82,9 +82,9 @@ OR hmb_ycode = '699917070' )  "
 
     Private Shared Function GetSearchQuery(search As HerbsSearchDTO, kind As HerbsMedKind) As String
         Dim sql As String
-        ' Available uses INNER JOIN, keeping only herbs that have a herbscalc row, and GROUP BY
+        ' User uses INNER JOIN, keeping only herbs that have a herbscalc row, and GROUP BY
         ' gives one row per ycode. The other kind keeps herbs without one, with null hc columns.
-        If kind = HerbsMedKind.Available Then
+        If kind = HerbsMedKind.User Then
             sql = $"
 SELECT herbsmedbasis.* FROM herbsmedbasis 
 INNER JOIN herbscalc
@@ -101,7 +101,7 @@ AND hmb_eymd >= DATE_FORMAT(now(), '%Y%m%d') "
         End If
 
         sql &= GetSearchWhere(search)
-        If kind = HerbsMedKind.Available Then
+        If kind = HerbsMedKind.User Then
             sql &= $"
 GROUP BY hmb_ycode "
         End If
