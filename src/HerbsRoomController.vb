@@ -6,8 +6,8 @@ Public Class HerbsRoomController
     Dim ReadOnly _mUsrR As clsVarSetup.userRecord
 
     ''' <summary>
-    ''' Stops at the first missing field. Gubun "0" also needs Pr_doctype, Pr_meonheo and Pr_name,
-    ''' and "1" needs Pub_yoyangkiho and Pub_name. Any other value needs only Code and Num. A
+    ''' Stops at the first missing field. Gubun "01" also needs Pr_doctype, Pr_meonheo and Pr_name,
+    ''' and "02" needs Pub_yoyangkiho and Pub_name. Any other value needs only Code and Num. A
     ''' Nothing field equals "" here, so it fails too.
     ''' </summary>
     Private Function ValidSave(hr As HerbsRoomModel, ByRef errorMessage As String) As Boolean
@@ -21,7 +21,7 @@ Public Class HerbsRoomController
         End If
 
         Select Case hr.Gubun
-            Case "0"
+            Case "01"
                 If hr.Pr_doctype = "" Then
                     errorMessage = "면허종류를 선택하세요.!!"
                     Return False
@@ -34,7 +34,7 @@ Public Class HerbsRoomController
                     errorMessage = "조제탕전 담당자명을 입력하세요.!!"
                     Return False
                 End If
-            Case "1"
+            Case "02"
                 If hr.Pub_yoyangkiho = "" Then
                     errorMessage = "공동이용탕전실 기관기호를 입력하세요.!!"
                     Return False

@@ -16,9 +16,10 @@ Public Class HerbsRxController
         Me.MUsrR = mUsrR
         Me.Jr = jr
         _resAction = resAction
-        _rxs = rxs
-        ' The first of rxs becomes the prescription under edit, whose keys Response later copies.
-        _prevRx = rxs(0)
+        ' No prescriptions of the day come as Nothing; the first of them becomes the prescription
+        ' under edit, whose keys Response later copies.
+        _rxs = If(rxs, New List(Of HerbsRxModel))
+        _prevRx = _rxs(0)
         view.SetController(Me)
         view.LoadDataAll(jr, _prevRx)
     End Sub

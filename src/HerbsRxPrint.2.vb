@@ -10,10 +10,6 @@ Partial Public Class HerbsRxPrint
     End Property
 
     ''' <summary>
-    ''' Pages are only appended, so each SetData call adds another full set.
-    ''' </summary>
-    Private _pages As New List(Of List(Of pelnodexModCommon.HerbsRxlModel))
-    ''' <summary>
     ''' List(Of pelnodexModCommon.HerbsRxlModel)를 인쇄
     ''' </summary>
     Private Sub InputLinesByRxls(rxls As List(Of pelnodexModCommon.HerbsRxlModel))

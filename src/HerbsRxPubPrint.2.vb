@@ -138,8 +138,6 @@ Partial Public Class HerbsRxPubPrint
         Next
     End Sub
 
-    Private _pages As New List(Of List(Of HerbsRxlModel))
-
     ''' <summary>
     ''' Header fields and page splits are built here. Print fills only the herb rows per page.
     ''' </summary>

@@ -291,7 +291,7 @@ Public Class herbsCalcAddControl
     Private Sub SetDataCalsc(yCode As String)
         Dim hcList As List(Of HerbsCalcModel) = HerbsCalcRepository.GetDatas(yCode)
 
-        Dim row As Integer = 1
+        Dim row As Integer = 0
         For Each hc In hcList
             If row >= SvCalc.RowCount Then
                 ' Rows are added in blocks of 10 while the loaded list outgrows the sheet.

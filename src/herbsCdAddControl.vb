@@ -26,7 +26,7 @@ Public Class herbsCdAddControl
             .HcCode = Code,
             .YCode = Trim(CellX(Sv, row, "약재코드").Value),
             .Sungbun = Trim(CellX(Sv, row, "성분코드").Value),
-            .Gagam = Left(CellX(Sv, row, "가감").Value, 1),
+            .Gagam = Strings.Left(CellX(Sv, row, "가감").Value, 1),
             .Amount = CDbl(Trim(CellX(Sv, row, "용량").Value)),
             .Dup = row + 1
         }
@@ -424,7 +424,7 @@ Public Class herbsCdAddControl
     Public Function TryGetDatasForSaving(ByRef saveModel As HerbsCdSavingModel) As Boolean
         ' The text was built as code & " " & name in LoadCommonData. Splitting it this way assumes
         ' a five-character subject code. For example, "12345 X" splits into "12345" and "X".
-        Dim subjectCode = Left(txtSubjectCode.Text, 5)
+        Dim subjectCode = Strings.Left(txtSubjectCode.Text, 5)
         Dim subjectName = Trim(Mid(txtSubjectCode.Text, 6))
 
         Dim hc As New HerbsCdModel With {

@@ -193,6 +193,14 @@ Public Class herbsRxAddControl
         Next
     End Sub
 
+    ''' <summary>
+    ''' Days (Chongto) of the patient's insured prescriptions in the visit's year.
+    ''' </summary>
+    Private Function GetChongtoOfYear() As Integer
+        Return HerbsRxRepository.GetModels(_view.Jr.Chart).
+            Where(Function(x) x.Gu = "0" AndAlso Strings.Left(x.Ymd, 4) = Strings.Left(_view.Jr.Ymd, 4)).Sum(Function(x) x.Chongto)
+    End Function
+
     Private Sub SetData(gubun As String, sim As String, gu As String, code As String, ymd As String, disease As String,
                         num As String, prDocType As String, prMeonheo As String, prName As String, pubCode As String,
                         pubYoyangkiho As String, pack As Integer, packCc As Decimal, packs As Integer, chongto As Integer, Yongbup As String, yongbupName As String, useDay As Integer)
@@ -297,6 +305,7 @@ Public Class herbsRxAddControl
         With rx
             .Auto = If(_rx?.Auto, 0)
             .Saup = _view.Jr.Saup
+            .Chart = _view.Jr.Chart
             .Ymd = _view.Jr.Ymd
             .Weibgu = _view.Jr.Weibgu
             .Yuhyung = _view.Jr.Yuhyung

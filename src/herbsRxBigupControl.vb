@@ -26,7 +26,7 @@ Public Class herbsRxBigupControl
     '약수가코드
     Friend Sub LoadList(ymd As String)
 
-        Dim YsDatas = YsData.GetList("ys_code, ys_hmcode", $"AND ys_etc17 = '1' AND (ys_jungji = '' OR ys_jungji < '{SqlText(ymd)}') ORDER BY ys_code ", True)
+        Dim YsDatas = YsData.GetList("ys_code, ys_hmcode", $"AND ys_etc17 = '1' AND (ys_jungji = '' OR ys_jungji > '{SqlText(ymd)}') ORDER BY ys_code ", True)
         Dim YsCodes = YsDatas.Select(Function(x) x.code)
 
         Dim JkDatas = JkData.GetList("jk_code, jk_kormyung", $"AND jk_code IN ('{String.Join("','", YsCodes.Select(Function(c) SqlText(c)))}') AND jk_ymd <= '{SqlText(ymd)}'", True)

@@ -10,9 +10,11 @@ Public Class CommonTests
     <Fact>
     Public Sub CheckListSubmitCheck_IsTrueOnlyAfterSelectLinkOfThatPatientAndDay()
         ResetDb()
-        Assert.False(Common.herbsCheckListSubmitCheck("11100011", "8001011234567", "20240105"))
-        Common.herbsSelectLink("BZ00000024", "11100011", "8001011234567", "20240105", "홍길동", "D1")
-        Assert.True(Common.herbsCheckListSubmitCheck("11100011", "8001011234567", "20240105"))
-        Assert.False(Common.herbsCheckListSubmitCheck("11100011", "8001011234567", "20240106"))
+        ' The e-form keeps its records across runs: a patient of this run's own.
+        Dim jumin = Date.Now.ToString("yyMMddHHmmssf")
+        Assert.False(Common.herbsCheckListSubmitCheck("11100011", jumin, "20240105"))
+        Common.herbsSelectLink("BZ00000024", "11100011", jumin, "20240105", "홍길동", "D1")
+        Assert.True(Common.herbsCheckListSubmitCheck("11100011", jumin, "20240105"))
+        Assert.False(Common.herbsCheckListSubmitCheck("11100011", jumin, "20240106"))
     End Sub
 End Class

@@ -15,7 +15,7 @@ Public Module TestSupport
     Public Sub ResetDb()
         modCommon.WSREC.DBDir = TestDb
         modCommon.WSREC.MisDir = TestDb & "_mis"
-        For Each db In {TestDb, TestDb & "log", TestDb & "_mis1", "cs2002", "hiraeform"}
+        For Each db In {TestDb, TestDb & "log", TestDb & "_mis1", "cs2002"}
             Exec($"DROP DATABASE IF EXISTS {db}", Nothing)
         Next
         Common.herbsTableCreate()
@@ -53,4 +53,32 @@ Public Module TestSupport
         Next
         Return rx.Auto
     End Function
+End Module
+
+''' <summary>Runs the screens' own code while closing the modal windows it opens.</summary>
+Public Module ScreenSupport
+    ''' <summary>
+    ''' Runs action; every modal window (a dialog or VB's MsgBox) that it opens is closed with
+    ''' answer as soon as it waits for the user.
+    ''' </summary>
+    Public Sub CloseDialogs(action As Action, Optional answer As DialogResult = DialogResult.Yes)
+        Dim closer As EventHandler = Sub()
+                                         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                             f.DialogResult = answer
+                                         Next
+                                     End Sub
+        AddHandler Application.Idle, closer
+        Try
+            action()
+        Finally
+            RemoveHandler Application.Idle, closer
+        End Try
+    End Sub
+
+    Public Sub CloseAllForms()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+            f.Dispose()
+        Next
+    End Sub
 End Module

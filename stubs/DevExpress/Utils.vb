@@ -70,7 +70,21 @@ Namespace DevExpress.Utils
 End Namespace
 
 Namespace DevExpress.Utils.Svg
+    ''' <summary>An SVG image; a resource file holds it as the bytes of its document.</summary>
+    <TypeConverter(GetType(SvgImageConverter))>
     Public Class SvgImage
+    End Class
+
+    Public Class SvgImageConverter
+        Inherits TypeConverter
+
+        Public Overrides Function CanConvertFrom(context As ITypeDescriptorContext, sourceType As Type) As Boolean
+            Return sourceType Is GetType(Byte())
+        End Function
+
+        Public Overrides Function ConvertFrom(context As ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object) As Object
+            Return New SvgImage()
+        End Function
     End Class
 End Namespace
 
