@@ -44,6 +44,29 @@ Public Module TestSupport
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The clinic's reference rows the screens read: unit 1 (institution 11100011), doctor D1
+    ''' (licence 1234), patients 1 (male) and 2 (female), herbs Y1..Y3 of ingredients S1..S3 (Y1 and
+    ''' Y4 share S1), base prescription P1 (안면신경마비, ingredients S1 4 and S2 6), disease code G510
+    ''' and fee code 40701.
+    ''' </summary>
+    Public Sub SeedReference()
+        Common.herbsTableCreate()
+        Exec("INSERT INTO kwasu VALUES (1, '11100011', '예시한의원', '02-111-2222', '02-111-3333', '서울시 중구 1')", TestDb)
+        Exec("INSERT INTO doctor VALUES ('D1', '20000101', '김한의', '1234', '3', '1', '80', '')", "cs2002")
+        Exec("INSERT INTO wj VALUES ('1', '홍길동', '홍길동', '8001011234567', 'M', '19800101'), ('2', '김영희', '김영희', '9002022345678', 'F', '19900202')", TestDb)
+        Exec("INSERT INTO herbsmed VALUES ('S1', '감초'), ('S2', '당귀'), ('S3', '천궁')", TestDb)
+        Exec("INSERT INTO herbsmedbasis VALUES ('Y1', '20000101', '99991231', '감초(국산)', '감초', 'A01', '가제약', 'S1', 500, '그램'),
+            ('Y2', '20000101', '99991231', '당귀(국산)', '당귀', 'A01', '가제약', 'S2', 1, '킬로그램'),
+            ('Y3', '20000101', '99991231', '천궁(국산)', '천궁', 'B02', '나제약', 'S3', 600, '그램'),
+            ('Y4', '20000101', '99991231', '감초(중국)', '감초', 'B02', '나제약', 'S1', 500, '그램')", TestDb)
+        Exec("INSERT INTO herbspress VALUES ('P1', '20000101', '99991231', '견정산', '안면신경마비', '안면신경마비', 'SUB01', '견정산류', 3000, 45000, '0')", TestDb)
+        Exec("INSERT INTO herbspresdetail VALUES ('SUB01', 'S1', '20000101', '99991231', '감초', 4), ('SUB01', 'S2', '20000101', '99991231', '당귀', 6)", TestDb)
+        Exec("INSERT INTO hsk VALUES ('G510', '20000101', '벨마비', '', '')", TestDb)
+        Exec("INSERT INTO ys VALUES ('40701', '0101', '1', '')", TestDb)
+        Exec("INSERT INTO jk VALUES ('40701', '20000101', '심층변증 방제기술료')", TestDb)
+    End Sub
+
     ''' <summary>Stores a prescription and its lines as the host would after resAction.</summary>
     Public Function SaveRx(rx As HerbsRxModel) As Long
         HerbsDb.Save(rx, "test", Nothing, "Auto")
