@@ -8,14 +8,15 @@ Imports pelnodexModCommon
 ''' modCommon.Msg boxes (recording their texts) so that no test waits on one.
 ''' </summary>
 Public Module TestSupport
-    Public Const TestDb As String = "brarito_test"
+    ''' <summary>BRARITO_TEST_DB lets runs side by side keep apart.</summary>
+    Public ReadOnly TestDb As String = If(Environment.GetEnvironmentVariable("BRARITO_TEST_DB"), "brarito_test")
     Public ReadOnly Messages As New List(Of String)
     Public Answers As New Queue(Of DialogResult)
 
     Public Sub ResetDb()
         modCommon.WSREC.DBDir = TestDb
         modCommon.WSREC.MisDir = TestDb & "_mis"
-        For Each db In {TestDb, TestDb & "log", TestDb & "_mis1", "cs2002"}
+        For Each db In {TestDb, TestDb & "log", TestDb & "_mis1"}
             Exec($"DROP DATABASE IF EXISTS {db}", Nothing)
         Next
         Common.herbsTableCreate()
@@ -53,7 +54,7 @@ Public Module TestSupport
     Public Sub SeedReference()
         Common.herbsTableCreate()
         Exec("INSERT INTO kwasu VALUES (1, '11100011', '예시한의원', '02-111-2222', '02-111-3333', '서울시 중구 1')", TestDb)
-        Exec("INSERT INTO doctor VALUES ('D1', '20000101', '김한의', '1234', '3', '1', '80', '')", "cs2002")
+        Exec("REPLACE INTO doctor VALUES ('D1', '20000101', '김한의', '1234', '3', '1', '80', '')", "cs2002")
         Exec("INSERT INTO wj VALUES ('1', '홍길동', '홍길동', '8001011234567', 'M', '19800101'), ('2', '김영희', '김영희', '9002022345678', 'F', '19900202')", TestDb)
         Exec("INSERT INTO herbsmed VALUES ('S1', '감초'), ('S2', '당귀'), ('S3', '천궁')", TestDb)
         Exec("INSERT INTO herbsmedbasis VALUES ('Y1', '20000101', '99991231', '감초(국산)', '감초', 'A01', '가제약', 'S1', 500, '그램'),
