@@ -54,6 +54,7 @@ Public Module TestSupport
     Public Sub SeedReference()
         Common.herbsTableCreate()
         Exec("INSERT INTO kwasu VALUES (1, '11100011', '예시한의원', '02-111-2222', '02-111-3333', '서울시 중구 1')", TestDb)
+        modCommon.TableCreate(modCommon.myCon, "", "cs2002", {"doctor"})
         Exec("REPLACE INTO doctor VALUES ('D1', '20000101', '김한의', '1234', '3', '1', '80', '')", "cs2002")
         Exec("INSERT INTO wj VALUES ('1', '홍길동', '홍길동', '8001011234567', 'M', '19800101'), ('2', '김영희', '김영희', '9002022345678', 'F', '19900202')", TestDb)
         Exec("INSERT INTO herbsmed VALUES ('S1', '감초'), ('S2', '당귀'), ('S3', '천궁')", TestDb)
