@@ -11,8 +11,10 @@ Public Class HerbsPrintTests
         Environment.SetEnvironmentVariable("BRARITO_PRINT_DIR", dir)
         action()
         If Not IO.Directory.Exists(dir) Then Return New List(Of String())
-        Return IO.Directory.GetFiles(dir).OrderBy(Function(f) CInt(IO.Path.GetFileNameWithoutExtension(f).Split("-"c)(2))).
+        Dim ret = IO.Directory.GetFiles(dir).OrderBy(Function(f) CInt(IO.Path.GetFileNameWithoutExtension(f).Split("-"c)(2))).
             Select(Function(f) IO.File.ReadAllLines(f)).ToList()
+        IO.Directory.Delete(dir, True)
+        Return ret
     End Function
 
     ''' <summary>The printed text of the cell with that tag or at "row,col", "" when nothing printed there.</summary>
