@@ -55,7 +55,7 @@ Public Class herbsInHistoryControl
     End Function
 
     Private Sub serachControl_Searched(search As HerbsSearchDTO) Handles serachControl.Searched
-        Dim bases = HerbsMedBasisRepository.GetSearchDatas(search, HerbsMedKind.Base)
+        Dim bases = HerbsMedBasisRepository.GetSearchDatas(search, HerbsMedKind.Base, paged:=False)
         ' This query is lazy and runs again for each consumer below.
         Dim yCodes = bases.Select(Function(x) x.Ycode)
         Dim ymds = HerbsInRepository.GetPurchaseDates(yCodes)

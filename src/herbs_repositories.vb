@@ -113,10 +113,10 @@ ORDER BY hc_ycode, hmb_medname"
 
     Const limitCount = 100
 
-    Public Shared Function GetSearchDatas(search As HerbsSearchDTO, kind As HerbsMedKind) As List(Of pelnodexModCommon.HerbsMedBasisModel)
+    Public Shared Function GetSearchDatas(search As HerbsSearchDTO, kind As HerbsMedKind, Optional paged As Boolean = True) As List(Of pelnodexModCommon.HerbsMedBasisModel)
         Dim sql As String = GetSearchQuery(search, kind)
-        ' Without a filter the herbs come limitCount at a time, page limitIndex (herbsList pages on scrolling).
-        If Not search.IsSearchDataExists Then sql &= $" LIMIT {search.limitIndex * limitCount}, {limitCount}"
+        ' Paged and without a filter the herbs come limitCount at a time, page limitIndex (herbsList pages on scrolling).
+        If paged AndAlso Not search.IsSearchDataExists Then sql &= $" LIMIT {search.limitIndex * limitCount}, {limitCount}"
 
         Using rd = MyReader(myCon, sql, WSREC.DBDir)
             Dim ret As New List(Of pelnodexModCommon.HerbsMedBasisModel)
