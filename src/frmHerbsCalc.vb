@@ -5,10 +5,6 @@ Public Class frmHerbsCalc
     Implements IHerbs
 
     Private cont As HerbsCalcController
-    ''' <summary>
-    ''' The last search, so Display can reload the herb list with it.
-    ''' </summary>
-    Private lastSearch As HerbsSearchDTO
 
     Public Sub New()
 
@@ -21,7 +17,6 @@ Public Class frmHerbsCalc
 
 #Region "Events"
     Private Sub searchControl_Searched(search As HerbsSearchDTO) Handles searchControl.Searched
-        lastSearch = search
         herbsList.LoadData(search)
     End Sub
 
@@ -76,6 +71,7 @@ Public Class frmHerbsCalc
     End Sub
 
     Public Sub Display() Implements IHerbs.Display
-        herbsList.LoadData(lastSearch)
+        ' A new search from the search control: the list's own search object has been paged on by scrolling.
+        searchControl.RaiseSearch()
     End Sub
 End Class
