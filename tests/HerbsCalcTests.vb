@@ -1,0 +1,85 @@
+Imports FarPoint.Win.Spread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread.modComSpread
+Imports pelnodexVarSetup.clsVarSetup
+
+Public Class HerbsCalcTests
+    ''' <summary>Raises the grid's event as the grid does for a user (its VB backing field).</summary>
+    Private Shared Sub Raise(spr As FpSpread, name As String, e As EventArgs)
+        Dim handler = CType(GetType(FpSpread).GetField(name & "Event", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(spr), [Delegate])
+        handler?.DynamicInvoke(spr, e)
+    End Sub
+
+    <Fact>
+    Public Sub PickHerb_AddPeriod_Save_ShowsInListAndDatabase()
+        ResetDb()
+        SeedReference()
+        Try
+            Call New brariTo.clsHerbs().ShowHerbsCalc(New userRecord With {.ID = "tester"})
+            Dim f = Application.OpenForms.OfType(Of brariTo.frmHerbsCalc).Single()
+            f.searchControl.SetSearch(brariTo.HerbsSearchKind.코드, "Y1")
+            f.searchControl.RaiseSearch()
+            Raise(f.herbsList.spr, "CellDoubleClick", New CellClickEventArgs(0, 1, MouseButtons.Left, False))
+            Assert.Equal("감초", New pelnodexModComSpread.SheetViewTagEditor(f.herbsAdd.sprInfo.ActiveSheet).GetValue("성분명칭"))
+
+            Dim sv = f.herbsAdd.sprCalc.ActiveSheet
+            CellX(sv, 0, "시작일자").Value = "20240101"
+            CellX(sv, 0, "종료일자").Value = "20241231"
+            CellX(sv, 0, "단가").Value = "10000"
+            Raise(f.herbsAdd.sprCalc, "EditChange", New EditorNotifyEventArgs(0, sv.Columns("단가").Index))
+            f.btnSave.PerformClick()
+
+            Dim saved = HerbsCalcRepository.GetDatas("Y1").Single()
+            Assert.Equal({"20240101", "20241231", "20"}, {saved.Symd, saved.Eymd, saved.Danga.ToString()})
+            Dim list = f.herbsList.spr.ActiveSheet
+            Assert.Equal({"Y1", "2024-01-01", "20"}, {"전산코드", "단가시작일자", "단가(g)"}.Select(Function(c) CStr(CellX(list, 0, c).Value)))
+        Finally
+            CloseAllForms()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TryGetDatasForSave_RefusesBadDatesAndOverlaps_WithRowNumbers()
+        ResetDb()
+        SeedReference()
+        HerbsCalcRepository.Save(New HerbsCalcModel With {.YCode = "Y1", .Symd = "20240101", .Eymd = "20241231", .Danga = 20}, "tester")
+        Using c As New brariTo.herbsCalcAddControl()
+            c.Clear()
+            c.SetData(HerbsMedBasisRepository.GetData("Y1", "20240101"))
+            Dim sv = c.sprCalc.ActiveSheet
+            Dim tryRow2 = Function(symd As String, eymd As String)
+                              CellX(sv, 1, "시작일자").Value = symd
+                              CellX(sv, 1, "종료일자").Value = eymd
+                              Return c.TryGetDatasForSave(Nothing, Nothing)
+                          End Function
+
+            Assert.False(c.TryGetDatasForSave(Nothing, Nothing))
+            Assert.False(tryRow2("20250230", ""))
+            Assert.False(tryRow2("20250301", "20250201"))
+            Assert.False(tryRow2("20241201", ""))
+            Assert.Equal({"변경할 정보가 없습니다.!!", "2번째 줄 시작일자를 확인하세요.!!", "2번째 줄 시작일자가 종료일자보다 큽니다.!!",
+                          "1, 2번째 줄 기간이 중복됩니다.!!"}, Messages)
+
+            ' A hidden saved row is to be deleted and no longer overlaps.
+            sv.Rows(0).Visible = False
+            Dim saves As IEnumerable(Of HerbsCalcModel) = Nothing, deletes As IEnumerable(Of HerbsCalcModel) = Nothing
+            Assert.True(c.TryGetDatasForSave(saves, deletes))
+            Assert.Equal("20241201-99991231", saves.Single().Symd & "-" & saves.Single().Eymd)
+            Assert.Equal("20240101", deletes.Single().Symd)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HerbsList_ListsPricedHerbsFirst_ThenByName()
+        ResetDb()
+        SeedReference()
+        HerbsCalcRepository.Save(New HerbsCalcModel With {.YCode = "Y3", .Symd = "20240101", .Eymd = "99991231", .Danga = 5}, "tester")
+        HerbsCalcRepository.Save(New HerbsCalcModel With {.YCode = "Y4", .Symd = "20240101", .Eymd = "99991231", .Danga = 7}, "tester")
+        Using l As New brariTo.herbsList()
+            l.LoadData(Nothing)
+            Dim sv = l.spr.ActiveSheet
+            Assert.Equal({"Y4", "Y3", "Y1", "Y2"}, Enumerable.Range(0, sv.RowCount).Select(Function(r) CStr(CellX(sv, r, "전산코드").Value)))
+            Assert.Equal("7", CStr(CellX(sv, 0, "단가(g)").Value))
+        End Using
+    End Sub
+End Class
