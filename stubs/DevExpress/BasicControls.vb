@@ -42,6 +42,12 @@ Namespace DevExpress.XtraEditors
                 AutoSize = False
             End Set
         End Property
+
+        ''' <summary>Mono's Label leaves out text lower than its line; the real one draws it.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If AutoSize Then MyBase.OnPaint(e) : Return
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.NoClipping)
+        End Sub
     End Class
 
     Public Class SimpleButton
