@@ -353,6 +353,7 @@ Public Class herbsCdAddControl
         txtDisease.Text = Nothing
         txtYCode.Text = Nothing
         txtName.Text = Nothing
+        txtSubjectCode.Text = Nothing
         dteJungji.EditValue = Nothing
 
         packInfo.Clear()
