@@ -76,9 +76,9 @@ Namespace pelnodexModComSpread
             Next
         End Sub
 
-        ''' <summary>Makes the right-clicked cell the active cell.</summary>
+        ''' <summary>Makes the right-clicked cell the active cell, keeping the selection when the cell lies in it.</summary>
         Public Sub SetActiveCell_RClick(spr As FpSpread, e As CellClickEventArgs)
-            If Not e.ColumnHeader Then spr.ActiveSheet.SetActiveCell(e.Row, e.Column)
+            If Not e.ColumnHeader AndAlso Not spr.ActiveSheet.IsSelected(e.Row, e.Column) Then spr.ActiveSheet.SetActiveCell(e.Row, e.Column)
         End Sub
 
         ''' <summary>Lays a picture over the grid at x, y with the given size; it is shown and printed.</summary>
