@@ -168,8 +168,7 @@ Namespace FarPoint.Win.Spread.CellType
         End Function
 
         Friend Overrides Sub Paint(g As Graphics, r As Rectangle, v As Object, fore As Color, font As Font, h As CellHorizontalAlignment, va As CellVerticalAlignment)
-            Dim img = If(Truthy(v), Picture.True, Picture.False)
-            If img IsNot Nothing Then g.DrawImage(img, Centered(r, img.Size)) : Return
+            ' The designers' pictures are kept as looks only: the box is drawn.
             Dim b = Centered(r, New Size(12, 12))
             g.FillRectangle(Brushes.White, b)
             g.DrawRectangle(Pens.DimGray, b)
