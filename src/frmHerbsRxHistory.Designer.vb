@@ -125,6 +125,7 @@ Partial Class frmHerbsRxHistory
         Me.Controls.Add(Me.spr)
         Me.Controls.Add(Me.pnlTop)
         Me.Name = "frmHerbsRxHistory"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "처방 이력"
         CType(Me.pnlTop, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.StackPanel1, System.ComponentModel.ISupportInitialize).EndInit()

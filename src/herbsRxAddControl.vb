@@ -693,6 +693,7 @@ Public Class herbsRxAddControl
     Private Function GetSumValue(kind As String, Optional all As Boolean = False) As Double
         Dim _sum As Double
         For i As Integer = 0 To Sv.RowCount - 1
+            If Not Sv.Rows(i).Visible Then Continue For
             Dim gagam = Strings.Left(pelnodexModComSpread.modComSpread.CellX(Sv, i, "가감").Value, 1)
             Dim value As Double = pelnodexModComSpread.modComSpread.CellX(Sv, i, kind).Value
             If gagam = "P" OrElse gagam = "O" Then

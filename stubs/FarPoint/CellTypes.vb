@@ -153,7 +153,7 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property FalsePressed As Image
     End Class
 
-    ''' <summary>A check box: the value is True or False, ticked by a click.</summary>
+    ''' <summary>A check box: the value is True or False, ticked by a click; drawn as a plain box (the designers' pictures are blank placeholders).</summary>
     Public Class CheckBoxCellType
         Inherits BaseCellType
         Public ReadOnly Property Picture As New CheckBoxPicture
@@ -168,8 +168,6 @@ Namespace FarPoint.Win.Spread.CellType
         End Function
 
         Friend Overrides Sub Paint(g As Graphics, r As Rectangle, v As Object, fore As Color, font As Font, h As CellHorizontalAlignment, va As CellVerticalAlignment)
-            Dim img = If(Truthy(v), Picture.True, Picture.False)
-            If img IsNot Nothing Then g.DrawImage(img, Centered(r, img.Size)) : Return
             Dim b = Centered(r, New Size(12, 12))
             g.FillRectangle(Brushes.White, b)
             g.DrawRectangle(Pens.DimGray, b)
