@@ -153,7 +153,7 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property FalsePressed As Image
     End Class
 
-    ''' <summary>A check box: the value is True or False, ticked by a click.</summary>
+    ''' <summary>A check box: the value is True or False, ticked by a click; drawn as a plain box (the designers' pictures are blank placeholders).</summary>
     Public Class CheckBoxCellType
         Inherits BaseCellType
         Public ReadOnly Property Picture As New CheckBoxPicture
