@@ -4,12 +4,6 @@ Imports pelnodexModComSpread.modComSpread
 Imports pelnodexVarSetup.clsVarSetup
 
 Public Class HerbsCalcTests
-    ''' <summary>Raises the grid's event as the grid does for a user (its VB backing field).</summary>
-    Private Shared Sub Raise(spr As FpSpread, name As String, e As EventArgs)
-        Dim handler = CType(GetType(FpSpread).GetField(name & "Event", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(spr), [Delegate])
-        handler?.DynamicInvoke(spr, e)
-    End Sub
-
     <Fact>
     Public Sub PickHerb_AddPeriod_Save_ShowsInListAndDatabase()
         ResetDb()
@@ -19,14 +13,14 @@ Public Class HerbsCalcTests
             Dim f = Application.OpenForms.OfType(Of brariTo.frmHerbsCalc).Single()
             f.searchControl.SetSearch(brariTo.HerbsSearchKind.코드, "Y1")
             f.searchControl.RaiseSearch()
-            Raise(f.herbsList.spr, "CellDoubleClick", New CellClickEventArgs(0, 1, MouseButtons.Left, False))
+            RaiseGrid(f.herbsList.spr, "CellDoubleClick", New CellClickEventArgs(0, 1, MouseButtons.Left, False))
             Assert.Equal("감초", New pelnodexModComSpread.SheetViewTagEditor(f.herbsAdd.sprInfo.ActiveSheet).GetValue("성분명칭"))
 
             Dim sv = f.herbsAdd.sprCalc.ActiveSheet
             CellX(sv, 0, "시작일자").Value = "20240101"
             CellX(sv, 0, "종료일자").Value = "20241231"
             CellX(sv, 0, "단가").Value = "10000"
-            Raise(f.herbsAdd.sprCalc, "EditChange", New EditorNotifyEventArgs(0, sv.Columns("단가").Index))
+            RaiseGrid(f.herbsAdd.sprCalc, "EditChange", New EditorNotifyEventArgs(0, sv.Columns("단가").Index))
             f.btnSave.PerformClick()
 
             Dim saved = HerbsCalcRepository.GetDatas("Y1").Single()

@@ -7,18 +7,9 @@ Public Class HerbsCdTests
     Private Shared ReadOnly User As New userRecord With {.ID = "tester"}
     Private Const Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
-    ''' <summary>Raises the grid's event as the grid does on a user's click, double-click or button press.</summary>
-    Private Shared Sub Raise(spr As FpSpread, evt As String, args As EventArgs)
-        CType(GetType(FpSpread).GetField(evt & "Event", Flags).GetValue(spr), [Delegate]).DynamicInvoke(spr, args)
-    End Sub
-
-    Private Shared Sub PressKey(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Flags).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
     ''' <summary>Right-clicks the line and picks caption in the gagam menu that opens.</summary>
     Private Shared Sub Gagam(add As brariTo.herbsCdAddControl, row As Integer, caption As String)
-        Raise(add.sprHerbs, "CellClick", New CellClickEventArgs(row, 0, MouseButtons.Right, False))
+        RaiseGrid(add.sprHerbs, "CellClick", New CellClickEventArgs(row, 0, MouseButtons.Right, False))
         Dim menu = CType(GetType(DevExpress.XtraBars.PopupMenu).GetField("_menu", Flags).GetValue(add.popGagam), ContextMenuStrip)
         menu.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = caption).PerformClick()
         menu.Close()
@@ -33,7 +24,7 @@ Public Class HerbsCdTests
                                          picked = True
                                          Dim sv = s.herbsList.spr.ActiveSheet
                                          Dim row = Enumerable.Range(0, sv.RowCount).First(Function(r) CType(sv.Cells(r, 0).Tag, HerbsMedBasisModel).Ycode = ycode)
-                                         Raise(s.herbsList.spr, "CellDoubleClick", New CellClickEventArgs(row, 0, MouseButtons.Left, False))
+                                         RaiseGrid(s.herbsList.spr, "CellDoubleClick", New CellClickEventArgs(row, 0, MouseButtons.Left, False))
                                      End Sub
         AddHandler Application.Idle, picker
         Try
@@ -74,7 +65,7 @@ Public Class HerbsCdTests
         Try
             Dim f = OpenPres()
             f.tabList.SelectedIndex = 1
-            Raise(f.herbsPresList.sprBase, "CellDoubleClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
+            RaiseGrid(f.herbsPresList.sprBase, "CellDoubleClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
             Assert.Equal({" S1 L 기준 4", " S2 L 기준 6"}, Lines(f.herbsAdd.sprHerbs.ActiveSheet))
 
             f.herbsAdd.txtCode.Text = "U1"
@@ -96,7 +87,7 @@ Public Class HerbsCdTests
         Try
             Call New brariTo.clsHerbs().ShowHerbsRx(User, New jrRecord With {.Chart = "1", .Ymd = "20240105", .Saup = "1", .Jinchal = "D1"}, Nothing)
             Dim rxf = Application.OpenForms.OfType(Of brariTo.frmHerbsRx).Single
-            Raise(rxf.herbsPresList.sprBase, "CellDoubleClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
+            RaiseGrid(rxf.herbsPresList.sprBase, "CellDoubleClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
             rxf.herbsRxAdd.btnCd.PerformClick()
 
             Dim f = Application.OpenForms.OfType(Of brariTo.frmHerbsCd).Single
@@ -165,13 +156,13 @@ Public Class HerbsCdTests
             Dim f = OpenPres()
             Dim add = f.herbsAdd, sv = add.sprHerbs.ActiveSheet
             f.tabList.SelectedIndex = 1
-            Raise(f.herbsPresList.sprBase, "CellDoubleClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
+            RaiseGrid(f.herbsPresList.sprBase, "CellDoubleClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
 
             ' A line without a herb takes no dose change.
             Gagam(add, 0, "가(加) 용량")
             Assert.Equal("등록되지 않은 코드입니다.!!", Messages.Last)
 
-            PickHerb(Sub() Raise(add.sprHerbs, "ButtonClicked", New EditorNotifyEventArgs(0, sv.Columns("addButton").Index)), "Y4")
+            PickHerb(Sub() RaiseGrid(add.sprHerbs, "ButtonClicked", New EditorNotifyEventArgs(0, sv.Columns("addButton").Index)), "Y4")
             Gagam(add, 0, "가(加) 용량")
             Gagam(add, 0, "감(減) 용량")
             Gagam(add, 0, "감(減) 제품")

@@ -3,17 +3,6 @@ Imports pelnodexModCommon
 Imports pelnodexVarSetup.clsVarSetup
 
 Public Class HerbsInTests
-    ''' <summary>Raises the grid's event as the grid does on a user's click, double-click or edit.</summary>
-    Private Shared Sub Raise(spr As FpSpread, evt As String, args As EventArgs)
-        Dim f = GetType(FpSpread).GetField(evt & "Event", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        CType(f.GetValue(spr), [Delegate]).DynamicInvoke(spr, args)
-    End Sub
-
-    Private Shared Sub PressKey(spr As FpSpread, row As Integer, key As Keys)
-        spr.ActiveSheet.SetActiveCell(row, 0)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(spr, {New KeyEventArgs(key)})
-    End Sub
-
     Private Shared Function Cell(sv As SheetView, row As Integer, columnTag As String) As Cell
         Return sv.Cells(row, sv.Columns(columnTag).Index)
     End Function
@@ -21,9 +10,9 @@ Public Class HerbsInTests
     ''' <summary>Types 용량 and 금액 into a line as the grid's editor does.</summary>
     Private Shared Sub TypeLine(spr As FpSpread, row As Integer, amount As String, kumak As String)
         spr.ActiveSheet.Cells(row, 4).Text = amount
-        Raise(spr, "EditChange", New EditorNotifyEventArgs(row, 4))
+        RaiseGrid(spr, "EditChange", New EditorNotifyEventArgs(row, 4))
         spr.ActiveSheet.Cells(row, 5).Text = kumak
-        Raise(spr, "EditChange", New EditorNotifyEventArgs(row, 5))
+        RaiseGrid(spr, "EditChange", New EditorNotifyEventArgs(row, 5))
     End Sub
 
     <Fact>
@@ -36,7 +25,7 @@ Public Class HerbsInTests
             Dim add = f.herbsInAdd.spr, list = f.herbsList.spr
             f.herbsInAdd.Date = #2024-02-10#
             For i = 1 To 2
-                Raise(list, "CellDoubleClick", New CellClickEventArgs(Enumerable.Range(0, list.ActiveSheet.RowCount).First(Function(r) Cell(list.ActiveSheet, r, "전산코드").Value = "Y1"), 1, MouseButtons.Left, False))
+                RaiseGrid(list, "CellDoubleClick", New CellClickEventArgs(Enumerable.Range(0, list.ActiveSheet.RowCount).First(Function(r) Cell(list.ActiveSheet, r, "전산코드").Value = "Y1"), 1, MouseButtons.Left, False))
             Next
             Assert.Equal({"2024-02-10", "2024-02-10"}, {add.ActiveSheet.Cells(0, 3).Text, add.ActiveSheet.Cells(1, 3).Text})
             add.ActiveSheet.Cells(1, 3).Text = "20240305"
@@ -48,8 +37,8 @@ Public Class HerbsInTests
 
             Dim hist = f.herbsInHistory
             Assert.Equal({"2024-03-05", "2024-02-10"}, {Cell(hist.sprBungi.ActiveSheet, 0, "구입일자").Text, Cell(hist.sprBungi.ActiveSheet, 1, "구입일자").Text})
-            Raise(hist.sprCode, "CellDoubleClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
-            Raise(add, "CellClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
+            RaiseGrid(hist.sprCode, "CellDoubleClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
+            RaiseGrid(add, "CellClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
             Dim ch = f.herbsInCodeHistory
             Assert.Equal({"감초(국산)", "2000", "60000", "30"}, {ch.txtHerbsName.Text, ch.txtSumAmount.Text, ch.txtSumKumak.Text, ch.txtUpperPrice.Text})
             Assert.Equal("2024-03-05", Cell(ch.Sv, 0, "입고일자").Text)
@@ -79,8 +68,8 @@ Public Class HerbsInTests
             Assert.Equal({"변경할 정보가 없습니다.!!", "2번째 줄 용량을 입력하세요.!!",
                           "2번째 줄 금액이 입력되지 않았습니다.!! 그래도 진행하시겠습니까?", "2번째 줄 일자를 입력하세요.!!"}, Messages)
 
-            PressKey(c.spr, 1, Keys.Delete)
-            PressKey(c.spr, 0, Keys.Delete)
+            c.spr.ActiveSheet.SetActiveCell(1, 0) : PressKey(c.spr, Keys.Delete)
+            c.spr.ActiveSheet.SetActiveCell(0, 0) : PressKey(c.spr, Keys.Delete)
             Assert.Equal({"Y1", ""}, {sv.Cells(0, 0).Value, If(sv.Cells(1, 0).Value, "")})
             Assert.False(sv.Rows(0).Visible)
             Assert.True(c.TryGetDatasForSave(saves, deletes))

@@ -86,11 +86,6 @@ Public Class HerbsRxListTests
         Return Enumerable.Range(0, sv.RowCount).Select(Function(r) CStr(sv.Cells(r, sv.Columns("차트번호").Index).Value)).ToArray()
     End Function
 
-    ''' <summary>Raises the grid's event as a user's press on the cell would.</summary>
-    Private Shared Sub RaiseGrid(spr As FpSpread, name As String, e As EventArgs)
-        CType(GetType(FpSpread).GetField(name & "Event", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(spr), [Delegate]).DynamicInvoke(spr, e)
-    End Sub
-
     ''' <summary>Keeps what the controller lists.</summary>
     Private Class ListView
         Implements brariTo.IHerbsRxList

@@ -51,23 +51,18 @@ Public Class HerbsRxTests
         Return HerbsRxRepository.GetModelWithRxl(SaveRx(rx))
     End Function
 
-    ''' <summary>Raises a grid event as the user's click or edit does.</summary>
-    Private Shared Sub Raise(spr As FpSpread, name As String, e As EventArgs)
-        CType(GetType(FpSpread).GetField(name & "Event", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(spr), [Delegate])?.DynamicInvoke(spr, e)
-    End Sub
-
     Private Shared Sub CallHidden(target As Object, type As Type, name As String, ParamArray args() As Object)
         type.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
     End Sub
 
     Private Shared Sub DoubleClick(spr As FpSpread, row As Integer)
-        Raise(spr, "CellDoubleClick", New CellClickEventArgs(row, 1, MouseButtons.Left, False))
+        RaiseGrid(spr, "CellDoubleClick", New CellClickEventArgs(row, 1, MouseButtons.Left, False))
     End Sub
 
     Private Shared Sub SetCell(f As brariTo.frmHerbsRx, row As Integer, col As String, value As Object)
         Dim sv = f.herbsRxAdd.sprHerbs.Sheets(0)
         sv.Cells(row, sv.Columns(col).Index).Value = value
-        Raise(f.herbsRxAdd.sprHerbs, "EditChange", New EditorNotifyEventArgs(row, sv.Columns(col).Index))
+        RaiseGrid(f.herbsRxAdd.sprHerbs, "EditChange", New EditorNotifyEventArgs(row, sv.Columns(col).Index))
     End Sub
 
     Private Shared Function Lines(rx As HerbsRxModel) As String()
@@ -199,7 +194,7 @@ Public Class HerbsRxTests
             Dim add = f.herbsRxAdd, sv = add.sprHerbs.Sheets(0)
             SetCell(f, 1, "용량", 7)
             sv.SetActiveCell(2, 0)
-            CallHidden(add.sprHerbs, GetType(Control), "OnKeyDown", New KeyEventArgs(Keys.Delete))
+            PressKey(add.sprHerbs, Keys.Delete)
             sv.SetActiveCell(0, 0)
             CallHidden(add.bBtn감용량, GetType(DevExpress.XtraBars.BarItem), "PerformClick")
             SetCell(f, 3, "용량", 1)
@@ -229,7 +224,7 @@ Public Class HerbsRxTests
             Dim hsv = f.herbsRxHistory.spr.Sheets(0), sv = f.herbsRxAdd.sprHerbs.Sheets(0)
             Assert.Equal({"2024-03-05", "2024-01-15"}, {hsv.Cells(0, 1).Value, hsv.Cells(1, 1).Value})
             Cursor.Position = New Point(100, 100)
-            Raise(f.herbsRxHistory.spr, "ButtonClicked", New EditorNotifyEventArgs(1, 0))
+            RaiseGrid(f.herbsRxHistory.spr, "ButtonClicked", New EditorNotifyEventArgs(1, 0))
             Dim pop = Application.OpenForms.OfType(Of brariTo.frmHerbsRxHistory).Single
             Assert.Equal({New Point(Cursor.Position.X + 10, Cursor.Position.Y + 10).ToString, "2"}, {pop.Location.ToString, pop.spr.Sheets(0).RowCount.ToString})
             Assert.StartsWith("2024-01-15", pop.lblInfo.Text)

@@ -100,6 +100,16 @@ Public Module ScreenSupport
         End Try
     End Sub
 
+    ''' <summary>Raises the grid's event (CellClick, CellDoubleClick, ButtonClicked, EditChange ...) as a user's action on it does.</summary>
+    Public Sub RaiseGrid(spr As FarPoint.Win.Spread.FpSpread, name As String, e As EventArgs)
+        CType(GetType(FarPoint.Win.Spread.FpSpread).GetField(name & "Event", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(spr), [Delegate])?.DynamicInvoke(spr, e)
+    End Sub
+
+    ''' <summary>Presses key on the control as the keyboard does.</summary>
+    Public Sub PressKey(c As Control, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+    End Sub
+
     Public Sub CloseAllForms()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
