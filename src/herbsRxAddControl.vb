@@ -313,6 +313,7 @@ Public Class herbsRxAddControl
             .Gu = cmbGu.GetValue
             .Gubun = cmbGubun.GetValue
             .Code = txtCode.Text
+            .Name = txtName.Text
             .Pr_doctype = cmbPrDocType.GetValue
             .Pr_meonheo = txtPrMeonheo.Text?.Trim
             .Pr_name = cmbPrName.Text?.Trim
