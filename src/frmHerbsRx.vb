@@ -131,7 +131,8 @@ Public Class frmHerbsRx
         Dim rx As HerbsRxModel = Nothing
         If Not herbsRxAdd.TryGetDatasForSaving(rx, rxs) Then Return
         rx.Check = checkListSubmit
-        cont.Response(rx, herbsRxSk.GetSelectedSkCode(), herbsRxBigup.GetYsCodes())
+        rx.Skcode = herbsRxSk.GetSelectedSkCode()
+        cont.Response(rx, rx.Skcode, herbsRxBigup.GetYsCodes())
         If willPrint Then
             Call New clsHerbs().PrintRxPub(rx)
         End If

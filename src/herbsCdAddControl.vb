@@ -70,7 +70,7 @@ Public Class herbsCdAddControl
 
         Dim row = 0
         For Each item In rx.Rxls
-            HerbsToSpread(row, item.Code, "", item.Amount, "L", item.Sungbun)
+            HerbsToSpread(row, item.Code, "", item.Amount, item.Gagam, item.Sungbun)
             row += 1
         Next
     End Sub

@@ -83,20 +83,20 @@ Public Class HerbsCdTests
 
     <Fact>
     Public Sub PrescriptionScreen_btnCd_OpensTheCodeScreenWithThatPrescription_ToSaveAsACode()
-        ResetDb() : SeedReference()
+        ResetDb() : SeedReference() : SeedCode()
         Try
             Call New brariTo.clsHerbs().ShowHerbsRx(User, New jrRecord With {.Chart = "1", .Ymd = "20240105", .Saup = "1", .Jinchal = "D1"}, Nothing)
             Dim rxf = Application.OpenForms.OfType(Of brariTo.frmHerbsRx).Single
-            RaiseGrid(rxf.herbsPresList.sprBase, "CellDoubleClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
+            RaiseGrid(rxf.herbsCdList.spr, "CellDoubleClick", New CellClickEventArgs(0, 0, MouseButtons.Left, False))
             rxf.herbsRxAdd.btnCd.PerformClick()
 
             Dim f = Application.OpenForms.OfType(Of brariTo.frmHerbsCd).Single
             Assert.Equal(brariTo.HerbsCdSelectedTabKind.기준처방, f.SelectedTabKind)
-            Assert.Equal({" S1 L 기준 4", " S2 L 기준 6"}, Lines(f.herbsAdd.sprHerbs.ActiveSheet))
-            f.herbsAdd.txtCode.Text = "U1"
+            Assert.Equal({"Y1 S1 L 기준 4", "Y2 S2 L 기준 6", "Y4 S1 N 가(加) 용량 2", "Y3 S3 M 가(加) 제품 1"}, Lines(f.herbsAdd.sprHerbs.ActiveSheet))
+            f.herbsAdd.txtCode.Text = "U2"
             CloseDialogs(Sub() f.btnSave.PerformClick())
-            Assert.Equal("P1", HerbsCdRepository.GetDataFromCode("U1").YCode)
-            Assert.Equal(2, HerbsCdlRepository.GetList("U1").Count)
+            Assert.Equal("P1", HerbsCdRepository.GetDataFromCode("U2").YCode)
+            Assert.Equal({"L", "L", "N", "M"}, HerbsCdlRepository.GetList("U2").Select(Function(x) x.Gagam))
         Finally
             CloseAllForms()
         End Try

@@ -107,7 +107,7 @@ Public Class HerbsRxTests
             Assert.Equal((4 * 20 + 6 * 30 + 2 * 40) * 10 * 2, rx.Kumak)
             Assert.Equal({"Y1 L 4 20 Insert 1", "Y2 L 6 30 Insert 2", "Y3 N 2 40 Insert 3"}, Lines(rx))
             Assert.Equal({"G510", "40701"}, {Got.Sk, Got.Ys.Single})
-            Assert.Contains(PrintedPages().Except(pages), Function(p) File.ReadAllText(p).Contains("홍길동"))
+            Assert.Contains(PrintedPages().Except(pages), Function(p) File.ReadAllText(p).Contains("홍길동") AndAlso File.ReadAllText(p).Contains("G510"))
         Finally
             CloseAllForms()
         End Try
