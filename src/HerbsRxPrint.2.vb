@@ -54,7 +54,7 @@ Partial Public Class HerbsRxPrint
         Sv.RowHeader.Visible = False
         _rx = rx
         _editor = New pelnodexModComSpread.SheetViewTagEditor(FpSpread1.Sheets(0))
-        ' This must run after _rx and _editor are set, because AddPages reads _rx.
+        ' This must run after _editor is set, because SetData fills it.
         SetData(rx)
     End Sub
 
@@ -62,6 +62,7 @@ Partial Public Class HerbsRxPrint
     ''' pelnodexModCommon.HerbsRxModel으로부터 data를 set
     ''' </summary>
     Sub SetData(rx As pelnodexModCommon.HerbsRxModel)
+        _rx = rx
         Dim wj = pelnodexModCommon.WjData.GetModel(rx.Chart, $"wj_csuname, {pelnodexModCommon.modCommon.Decryptsql("wj_jumin", "wj_jumin")}", Nothing, False)
 
         '요양기관기관
@@ -130,6 +131,7 @@ Partial Public Class HerbsRxPrint
 
     Private Sub AddPages()
         Dim lines = _rx.Rxls
+        _pages.Clear()
         ' Integer division rounds up to whole pages: 30 lines give 1 page, 31 give 2. An empty
         ' list still gives one page, because (-1) \ 30 is 0.
         Dim page_count = (lines.Count - 1) \ LINECOUNT + 1

@@ -125,6 +125,7 @@ Partial Public Class HerbsRxPubPrint
 
     Private Sub AddPages()
         Dim targetRxls = _rx.Rxls
+        _pages.Clear()
         ' 31 lines gives 30 \ 30 + 1 = 2 pages, and 30 lines gives 1. With no lines, -1 \ 30
         ' truncates to 0, so one page with an empty range still prints.
         Dim pageCount = (targetRxls.Count - 1) \ LINECOUNT + 1
@@ -174,6 +175,7 @@ Partial Public Class HerbsRxPubPrint
     End Sub
 
     Public Sub SetData(rx As HerbsRxModel)
+        _rx = rx
         Dim chart = WjData.GetModel(rx.Chart, $"wj_csuname, {Decryptsql("wj_jumin", "wj_jumin")}", Nothing, False)
         Dim gubun = If(Trim(rx.Gubun) = "03", "[약국]", If(Trim(rx.Gubun) = "02", "[공동이용탕전실]", "[자체탕전]"))
         Dim sign = clsKicho.getDoctorSign(clsCalcModule.getJinhcalFromJrAuto(rx.Saup, rx.Ymd, rx.Jrauto, True), rx.Ymd)
@@ -221,7 +223,7 @@ Partial Public Class HerbsRxPubPrint
         ' otherwise.
         If Trim(rx.Gubun) = "02" Then
             ' If no room matches, pub is Nothing and the phone cell gets Nothing.
-            Dim pub As HerbsRoomModel = If(rx.Gubun = "02", HerbsRoomRepository.GetModelByYoyangKiho(rx.Pub_yoyangkiho), Nothing)
+            Dim pub As HerbsRoomModel = If(Trim(rx.Gubun) = "02", HerbsRoomRepository.GetModelByYoyangKiho(rx.Pub_yoyangkiho), Nothing)
             Me._editor.SetValue("v공동기관명", rx.Pub_name)
             Me._editor.SetValue("v공동기관기호", rx.Pub_yoyangkiho)
             Me._editor.SetValue("v공동전화번호", pub?.Pub_Tel)
@@ -249,8 +251,7 @@ Partial Public Class HerbsRxPubPrint
             Me._editor.SetValue("v조제연월일", "")
         End If
 
-        ' _pages is never cleared, so each SetData call appends another full set of pages for
-        ' Print.
+        ' AddPages replaces the pages of an earlier SetData call.
         AddPages()
     End Sub
 

@@ -51,6 +51,7 @@ Public Class clsHerbs
         ' opens modally.
         frm.firstSetting(hmbM)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Public Sub ShowHerbsRx(mUsrR As userRecord, jr As pelnodexCalculateStructure.clsCalculateStructure.jrRecord, rxs As IEnumerable(Of HerbsRxModel), resAction As Action(Of HerbsRxModel, HerbsRxModel, String, List(Of String)))
@@ -102,7 +103,9 @@ Public Class clsHerbs
 
     Public Sub PrintRxPharm(rxAuto As Long)
         Dim rx = HerbsRxRepository.GetModelWithRxl(rxAuto)
-        PrintRxPub(rx)
+        Using ctlr = New HerbsRxPubPrint(rx, True)
+            ctlr.Print()
+        End Using
     End Sub
 
 

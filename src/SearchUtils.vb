@@ -5,5 +5,6 @@ Public Class SearchUtils
     Dim frm As frmHerbsSearch = New frmHerbsSearch(searchKind, searchText, dataSelectedAction)
     ' Blocks until the dialog closes. The result comes back only through dataSelectedAction.
     frm.ShowDialog()
+    frm.Dispose()
   End Sub
 End Class

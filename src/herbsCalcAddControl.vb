@@ -177,8 +177,8 @@ Public Class herbsCalcAddControl
 
             ' Per-gram price is the package price divided by the package size in grams. For
             ' example, 용량 2 with 단위 킬로그램 and 단가 10000 gives 10000 / 2000 = 5. Any other unit
-            ' divides by 1.
-            CellX(SvCalc, e.Row, "단가(g)").Value = Math.Round(dangaOld / yongryang, 4)
+            ' divides by 1. With no package size the per-gram price is left as it is.
+            If yongryang <> 0 Then CellX(SvCalc, e.Row, "단가(g)").Value = Math.Round(dangaOld / yongryang, 4)
         End If
     End Sub
 

@@ -56,6 +56,7 @@ Public Class herbsCdList
     End Sub
 
     Private Sub spr_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles spr.CellDoubleClick
+        If e.ColumnHeader Then Exit Sub
         ' With no rows there is no prescription to hand to the host.
         If Sv.RowCount = 0 Then Exit Sub
 

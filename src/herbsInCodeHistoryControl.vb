@@ -87,7 +87,9 @@ Public Class herbsInCodeHistoryControl
         _loadInfo = New LoadInfo With {.YCode = yCode, .Ymd = ymd}
 
         SetBasicInfos()
+        isLoaded = False
         SetSearchInfos(dte)
+        isLoaded = True
 
         Dim his = GetHis()
         SetSpreadInfos(his)
@@ -115,8 +117,8 @@ Public Class herbsInCodeHistoryControl
     End Sub
 
     Private Sub seYear_EditValueChanged(sender As Object, e As EventArgs) Handles seYear.EditValueChanged, seBungi.EditValueChanged
-        ' isLoaded is False during construction and Clear, so setting the spin values there does
-        ' not start a reload.
+        ' isLoaded is False during construction, Clear and LoadData, so setting the spin values
+        ' there does not start a reload.
         If isLoaded = False OrElse _loadInfo Is Nothing Then Return
 
         ' Quarter times 3 gives the quarter's last month, so the date always falls inside the

@@ -103,12 +103,14 @@ Public Class herbsInHistoryControl
     End Sub
 
     Private Sub spr_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprBungi.CellDoubleClick
+        If e.ColumnHeader Then Exit Sub
         ' Only one argument is ever set, a date here and a code below, so the host can tell which
         ' list fired.
         RaiseEvent DataSelected(SvBungi.Cells(e.Row, 0).Tag, Nothing)
     End Sub
 
     Private Sub sprCode_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprCode.CellDoubleClick
+        If e.ColumnHeader Then Exit Sub
         RaiseEvent DataSelected(Nothing, SvCode.Cells(e.Row, 0).Value)
     End Sub
 

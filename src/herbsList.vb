@@ -28,6 +28,7 @@ Public Class herbsList
    End Function
 
    Private Sub sprBase_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles spr.CellDoubleClick
+      If e.ColumnHeader Then Exit Sub
       Dim o As HerbsMedBasisModel = GetHbmFromSpread(Sv, e.Row)
       If UCase(Me.ParentForm.Name) = "FRMHERBSSEARCH" Then
             If Trim(Trim(CellX(Sv, e.Row, "단가시작일자").Value)) = "" Then
@@ -43,10 +44,10 @@ Public Class herbsList
    Private Sub spr_TopChange(sender As Object, e As TopChangeEventArgs) Handles spr.TopChange
         ' spr.ActiveSheet.RowCount 가 화면상에 나타낸 행수이다.
         ' spr.GetViewportBottomRow(0) 가 화면상에 출력된 마지막 행 번호이다.
-        ' 이 행번호가 행수와 일치하면 스크롤바가 제일 하단에 도달한 것으로 본다.
+        ' 행번호는 0부터 세므로, 행번호 + 1 이 행수와 일치하면 스크롤바가 제일 하단에 도달한 것으로 본다.
         Dim c As Integer = spr.GetViewportBottomRow(0)
         ' c > 0 keeps an empty sheet from triggering a load.
-        If c > 0 AndAlso spr.Sheets(0).RowCount = c Then
+        If c > 0 AndAlso spr.Sheets(0).RowCount = c + 1 Then
             DisplayHerbsBaseTopChanged()
         End If
     End Sub

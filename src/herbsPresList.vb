@@ -10,6 +10,7 @@ Public Class herbsPresList
     Private Ymd As String
 
     Private Sub sprBase_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprBase.CellDoubleClick
+        If e.ColumnHeader Then Exit Sub
         Dim obj = CellX(Sv, e.Row, 0).Tag
 
         ' A row with no tag gives Nothing here, which If treats as False. Only an exact

@@ -644,13 +644,13 @@ Public Class herbsRxAddControl
     Private Sub cmbPubName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbPubName.SelectedIndexChanged
         ' Ignored until the constructor has filled the combos.
         If _loaded = False Then Return
-        Dim room = DirectCast(cmbPubName.GetItem.Data, HerbsRoomModel)
+        Dim room = DirectCast(cmbPubName.GetItem?.Data, HerbsRoomModel)
         txtPubYoyangkiho.Text = room?.Pub_yoyangkiho
     End Sub
 
     Private Sub cmbPrName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbPrName.SelectedIndexChanged
         If _loaded = False Then Return
-        Dim doctor = DirectCast(cmbPrName.GetItem.Data, pelnodexModels.Cs2002.Doctor)
+        Dim doctor = DirectCast(cmbPrName.GetItem?.Data, pelnodexModels.Cs2002.Doctor)
         If doctor IsNot Nothing Then
             cmbPrDocType.SetValue(doctor.Kind)
             txtPrMeonheo.Text = doctor.Meonheo

@@ -41,10 +41,10 @@ Public Class herbsRxBigupControl
         For i As Int32 = 0 To Sv.RowCount - 1
             Dim YsData = YsDatas(i)
             ' Takes the newest name row dated on or before ymd; older rows for the same code are
-            ' ignored.
+            ' ignored. A code with no such row gets no name.
             Dim JkData = JkDatasByCode(YsData.code).OrderByDescending(Function(x) x.ymd).ElementAtOrDefault(0)
             modComSpread.CellX(Sv, i, "약수가코드").Value = YsData.code
-            modComSpread.CellX(Sv, i, "명칭").Value = JkData.kormyung
+            modComSpread.CellX(Sv, i, "명칭").Value = JkData?.kormyung
             ' hmcode splits into a two-character section and a two-character item, so "0512" gives
             ' "05" and "12"; shorter codes give shorter or empty parts.
             modComSpread.CellX(Sv, i, "항").Value = Microsoft.VisualBasic.Left(YsData.hmcode, 2)

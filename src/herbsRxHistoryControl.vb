@@ -41,7 +41,7 @@ Public Class herbsRxHistoryControl
                 '데이터 로드
                 .LoadData(rxAuto)
 
-                .Show(owner)
+                If Not .Visible Then .Show(owner)
             End With
         End Sub
 

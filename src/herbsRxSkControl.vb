@@ -56,6 +56,7 @@ Public Class herbsRxSkControl
         Dim skCodes = ConvertHerbsUtils.DiseaseToSkCodes(disease).skCodes
 
         If skCodes Is Nothing OrElse skCodes.Length = 0 Then
+            Sv.RowCount = 0
         Else
             Dim skCodeFilters = skCodes.Select(Function(x) $"sk_code LIKE '{x}%'")
             Dim filter = $"

@@ -264,7 +264,7 @@ Partial Class packInfoControl
         Me.seHour.Properties.IsFloatValue = False
         Me.seHour.Properties.MaskSettings.Set("mask", "N00")
         Me.seHour.Properties.MaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
-        Me.seHour.Properties.MinValue = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.seHour.Properties.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.seHour.Size = New System.Drawing.Size(38, 20)
         Me.seHour.TabIndex = 39
         '

@@ -64,7 +64,7 @@ Public Class HerbsCalcTests
     End Sub
 
     <Fact>
-    Public Sub HerbsList_ListsPricedHerbsFirst_ThenByName()
+    Public Sub HerbsList_ListsPricedHerbsFirst_ThenByName_AndLoadsTheNextPageAtTheBottom()
         ResetDb()
         SeedReference()
         HerbsCalcRepository.Save(New HerbsCalcModel With {.YCode = "Y3", .Symd = "20240101", .Eymd = "99991231", .Danga = 5}, "tester")
@@ -74,6 +74,37 @@ Public Class HerbsCalcTests
             Dim sv = l.spr.ActiveSheet
             Assert.Equal({"Y4", "Y3", "Y1", "Y2"}, Enumerable.Range(0, sv.RowCount).Select(Function(r) CStr(CellX(sv, r, "전산코드").Value)))
             Assert.Equal("7", CStr(CellX(sv, 0, "단가(g)").Value))
+        End Using
+
+        Exec("INSERT INTO herbsmedbasis VALUES " & String.Join(", ", Enumerable.Range(10, 100).Select(Function(i) $"('Z{i}', '20000101', '99991231', '약{i}', '약', 'A01', '가제약', 'S1', 1, '그램')")), TestDb)
+        Using f As New Form With {.Size = New Size(800, 400)}, l As New brariTo.herbsList With {.Dock = DockStyle.Fill}
+            f.Controls.Add(l)
+            f.Show()
+            l.LoadData(Nothing)
+            Dim sv = l.spr.ActiveSheet
+            Assert.Equal(100, sv.RowCount)
+            sv.SetActiveCell(99, 1)
+            Assert.Equal(104, sv.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PricePerGram_DividesByTheSizeInGrams_AndWaitsForASize()
+        ResetDb()
+        SeedReference()
+        Using c As New brariTo.herbsCalcAddControl()
+            Dim sv = c.sprCalc.ActiveSheet
+            Dim perGram = Function(hmb As HerbsMedBasisModel)
+                              c.Clear()
+                              c.SetData(hmb)
+                              CellX(sv, 0, "단가").Value = "10000"
+                              RaiseGrid(c.sprCalc, "EditChange", New EditorNotifyEventArgs(0, sv.Columns("단가").Index))
+                              Return CStr(CellX(sv, 0, "단가(g)").Value)
+                          End Function
+            Assert.Equal("10", perGram(HerbsMedBasisRepository.GetData("Y2", "20240101")))
+            Dim noSize = HerbsMedBasisRepository.GetData("Y1", "20240101")
+            noSize.Content = 0
+            Assert.Null(perGram(noSize))
         End Using
     End Sub
 End Class

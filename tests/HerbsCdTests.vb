@@ -73,6 +73,11 @@ Public Class HerbsCdTests
 
             f.tabList.SelectedIndex = 0
             Assert.Equal("U1", Cell(f.herbsCdList.spr.ActiveSheet, 0, "사용자코드"))
+            ' A double-click on the column header picks no code.
+            Dim picked As HerbsCdModel = Nothing
+            AddHandler f.herbsCdList.Selected, Sub(x) picked = x
+            RaiseGrid(f.herbsCdList.spr, "CellDoubleClick", New CellClickEventArgs(0, 1, MouseButtons.Left, True))
+            Assert.Null(picked)
             Dim hc = HerbsCdRepository.GetDataFromCode("U1")
             Assert.Equal("P1 견정산 SUB01", $"{hc.YCode} {hc.Name} {hc.subjectCode}")
             Assert.Equal({"S1 L 4", "S2 L 6"}, HerbsCdlRepository.GetList("U1").Select(Function(x) $"{x.Sungbun} {x.Gagam} {x.Amount}"))

@@ -79,8 +79,8 @@ Public Class HerbsRxTests
         Seed()
         Exec("INSERT INTO bh VALUES ('1', '20240301', 'ACC1'), ('1', '20240201', 'ACC0')", TestDb)
         Exec("INSERT INTO hsk VALUES ('G519', '20000101', '중지', '', '20200101'), ('N944', '20000101', '월경통', '', '')", TestDb)
-        Exec("INSERT INTO ys VALUES ('40702', '0102', '1', '20990101'), ('40703', '0103', '1', '20200101'), ('40704', '0104', '', '')", TestDb)
-        Exec("INSERT INTO jk VALUES ('40702', '20000101', '조제료'), ('40703', '20000101', '중지된 수가')", TestDb)
+        Exec("INSERT INTO ys VALUES ('40702', '0102', '1', '20990101'), ('40703', '0103', '1', '20200101'), ('40704', '0104', '', ''), ('40705', '0105', '1', '')", TestDb)
+        Exec("INSERT INTO jk VALUES ('40702', '20000101', '조제료'), ('40703', '20000101', '중지된 수가'), ('40705', '20990101', '새 수가')", TestDb)
         Try
             Dim f = Open(Visit(Submitted, "07"))
             Assert.Equal({"홍길동", "M", "44"}, {f.herbsRxPatientInfo.txtSuname.Text, f.herbsRxPatientInfo.txtSex.Text, f.herbsRxPatientInfo.txtAge.Text})
@@ -94,7 +94,7 @@ Public Class HerbsRxTests
             DoubleClick(f.herbsCdList.spr, 0)
             Dim codes = Function(sv As SheetView) Enumerable.Range(0, sv.RowCount).Select(Function(r) sv.Cells(r, 1).Value).ToArray()
             Assert.Equal({"G510"}, codes(f.herbsRxSk.sprSk.Sheets(0)))
-            Assert.Equal({"40701", "40702"}, codes(f.herbsRxBigup.spr.Sheets(0)))
+            Assert.Equal({"40701", "40702", "40705"}, codes(f.herbsRxBigup.spr.Sheets(0)))
             f.herbsRxSk.sprSk.Sheets(0).Cells(0, 0).Value = True
             f.herbsRxBigup.spr.Sheets(0).Cells(0, 0).Value = True
             Dim pages = PrintedPages()
@@ -252,6 +252,32 @@ Public Class HerbsRxTests
                 Assert.Equal(3, Got.Rx.Rxls.Count)
                 Assert.Equal(If(answer = DialogResult.No, {today.Auto, 7, today.Auto}, {0L, 0L, 0L}), {Got.Rx.Auto, Got.Rx.Jrauto, If(Got.Prev?.Auto, 0L)})
             Next
+        Finally
+            CloseAllForms()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LoadingAnotherCodeOrPrescription_EmptiesTheDiseaseList_AndTheRoomAndDoctorWithNoDefault()
+        Seed()
+        Exec("UPDATE herbsroom SET hr_def = '0'", TestDb)
+        Exec("INSERT INTO herbscd VALUES ('U2', '', '기타처방', '', '', '', '', 3, 30, 120, 10, '')", TestDb)
+        Dim past = Stored("20240115", "0", "Y1 L 4 10")
+        Dim jr = Visit(Submitted)
+        jr.Jinchal = "D9"
+        Try
+            Dim f = Open(jr)
+            Dim add = f.herbsRxAdd, sk = f.herbsRxSk.sprSk.Sheets(0)
+            DoubleClick(f.herbsCdList.spr, 0)
+            Assert.Equal(1, sk.RowCount)
+            DoubleClick(f.herbsCdList.spr, 1)
+            Assert.Equal({0, 0}, {add.sprHerbs.Sheets(0).RowCount, sk.RowCount})
+
+            add.cmbPubName.SetValue("R2")
+            add.cmbPrName.SelectedIndex = 0
+            Assert.Equal({"33300033", "1234"}, {add.txtPubYoyangkiho.Text, add.txtPrMeonheo.Text})
+            DoubleClick(f.herbsRxHistory.spr, 0)
+            Assert.Equal({Nothing, "김한의", "1"}, {add.cmbPubName.GetValue, add.cmbPrName.Text, add.sprHerbs.Sheets(0).RowCount.ToString})
         Finally
             CloseAllForms()
         End Try

@@ -8,6 +8,9 @@ Public Class PackInfoControlTests
             Assert.Equal(30, c.Packs)
             c.PackCc = 120
             c.yMinute = 10
+            c.yHour = 1
+            c.seHour.DownButton()
+            Assert.Equal(0, c.yHour)
             c.Clear()
             Assert.Equal({2, 5, 10, 30}, {c.Pack, c.Chongto, c.Packs, c.yMinute})
             Assert.Equal(0, c.PackCc)

@@ -123,11 +123,11 @@ Namespace FarPoint.Win.Spread
             _inputMaps(mode) = map
         End Sub
 
-        ''' <summary>The number (index + 1) of the last row shown, so it equals RowCount once the
-        ''' grid is scrolled to its end; 0 when no row is shown.</summary>
+        ''' <summary>The index of the last row shown, so it is RowCount - 1 once the grid is scrolled
+        ''' to its end; 0 when no row is shown.</summary>
         Public Function GetViewportBottomRow(viewport As Integer) As Integer
             Dim rs = VisRows()
-            Return If(rs.Count = 0, 0, rs.Last()(0) + 1)
+            Return If(rs.Count = 0, 0, rs.Last()(0))
         End Function
 
 #Region "Layout"
@@ -325,9 +325,9 @@ Namespace FarPoint.Win.Spread
         Protected Overrides Sub OnMouseDoubleClick(e As MouseEventArgs)
             MyBase.OnMouseDoubleClick(e)
             Dim h = HitTest(e.Location)
-            If h Is Nothing OrElse h(0) = 1 Then Return
-            RaiseEvent CellDoubleClick(Me, New CellClickEventArgs(h(1), h(2), e.Button, False))
-            If e.Button = MouseButtons.Left Then BeginEdit(Nothing)
+            If h Is Nothing Then Return
+            RaiseEvent CellDoubleClick(Me, New CellClickEventArgs(h(1), h(2), e.Button, h(0) = 1))
+            If h(0) = 0 AndAlso e.Button = MouseButtons.Left Then BeginEdit(Nothing)
         End Sub
 
         Protected Overrides Sub OnMouseWheel(e As MouseEventArgs)
