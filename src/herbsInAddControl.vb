@@ -107,9 +107,8 @@ Public Class herbsInAddControl
             Dim hiCur = GetHi(row)
             Dim info As New HiSaveInfo With {.Row = row}
 
-            ' Rows without a code are blank filler and are neither saved nor deleted; a hidden
-            ' loaded row is still deleted.
-            If hiCur.Ycode = "" AndAlso (Sv.Rows(row).Visible OrElse hiPrev Is Nothing) Then
+            ' Rows without a code are blank filler and are neither saved nor deleted.
+            If hiCur.Ycode = "" Then
                 Continue For
             End If
 
