@@ -262,7 +262,7 @@ Public Class HerbsRxTests
         Seed()
         Exec("UPDATE herbsroom SET hr_def = '0'", TestDb)
         Exec("INSERT INTO herbscd VALUES ('U2', '', '기타처방', '', '', '', '', 3, 30, 120, 10, '')", TestDb)
-        Dim past = Stored("20240115", "0", "Y1 L 4 10")
+        Stored("20240115", "0", "Y1 L 4 10")
         Dim jr = Visit(Submitted)
         jr.Jinchal = "D9"
         Try
