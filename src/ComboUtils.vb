@@ -24,7 +24,7 @@ Public Class ComboUtils
     ''' Lists doctors whose doctor_ymd is on or before Ymd and whose doctor_jungji is empty or not
     ''' before Ymd; these compare as strings, so Ymd must share their format.
     ''' </summary>
-    Friend Shared Sub AddPrescription(cmb As ComboBoxEdit, Ymd As String)
+    Friend Shared Sub AddPrescribers(cmb As ComboBoxEdit, Ymd As String)
         Dim sSql As String =
 " 
       SELECT doctor_code, doctor_name, doctor_meonheo, doctor_kind, doctor_saup, doctor_kwamok FROM doctor 

@@ -72,10 +72,6 @@ Namespace Global.pelnodexModCommon
         Sub New()
             MyBase.New("herbsrx", "rx_")
         End Sub
-
-        Public Function IsEqauls(rx As HerbsRxModel) As Boolean
-            Return IsEquals(rx)
-        End Function
     End Class
 
     ''' <summary>A herb line of a prescription (herbsrxl).</summary>

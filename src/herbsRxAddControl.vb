@@ -70,7 +70,6 @@ Public Class herbsRxAddControl
 
     Private Function GetUpperDanga() As Double
         Dim code = Trim(txtCode.Text)
-        Dim disease = Trim(txtDisease.Text)
         Dim ymd = Replace(txtYmd.Text, "-", "")
         ' The date is passed without dashes, because txtYmd shows it as 0000-00-00.
         Return HerbsPresRepository.GetDanga(code, ymd)
@@ -110,11 +109,10 @@ Public Class herbsRxAddControl
 
     Private Sub HerbsToSpread(row As Integer, yCode As String, name As String, amount As Double, gagam As String, sungbun As String, Optional rxl As HerbsRxlModel = Nothing)
 
-        Dim tangCode As String = yCode
-        Dim tangname As String = ""
+        Dim herbName As String = ""
 
-        Dim result = HerbsMedBasisRepository.GetNames(tangCode)
-        tangname = result.Item2 '이건 약재명 입니다.
+        Dim result = HerbsMedBasisRepository.GetNames(yCode)
+        herbName = result.Item2
 
 
         Dim sungname As String = HerbsMedRepository.GetSungbunName(sungbun)
@@ -129,7 +127,7 @@ Public Class herbsRxAddControl
 
 
         pelnodexModComSpread.modComSpread.CellX(Sv, row, "약재코드").Value = yCode
-        pelnodexModComSpread.modComSpread.CellX(Sv, row, "본초명").Value = tangname
+        pelnodexModComSpread.modComSpread.CellX(Sv, row, "본초명").Value = herbName
         pelnodexModComSpread.modComSpread.CellX(Sv, row, "약재명칭").Value = If(name = "", sungname, name)
         pelnodexModComSpread.modComSpread.CellX(Sv, row, "용량").Value = amount
         pelnodexModComSpread.modComSpread.CellX(Sv, row, "가감").Value = $"{gagam} {ConvertHerbsUtils.GagamToText(gagam)}"
@@ -211,9 +209,9 @@ Public Class herbsRxAddControl
         ' ticks the fee box; under 10 gives "0" (insured), otherwise "3". Example: a count of 10
         ' gives "3".
         If sim = "" AndAlso If(_rx?.Auto, 0) = 0 Then
-            Dim ch = GetChongtoOfYear()
-            chkSim.Checked = ch = 0
-            cmbGu.SetValue(If(ch < 10, "0", "3"))
+            Dim chongtoOfYear = GetChongtoOfYear()
+            chkSim.Checked = chongtoOfYear = 0
+            cmbGu.SetValue(If(chongtoOfYear < 10, "0", "3"))
         Else
             chkSim.Checked = sim = "Y"
             cmbGu.SetValue(gu)
@@ -225,9 +223,9 @@ Public Class herbsRxAddControl
         txtSubject.Text = ""
 
         If Trim(code) <> "" Then
-            Dim hmd = HerbsPresRepository.GetModel(code)
-            If Not hmd Is Nothing Then
-                txtSubject.Text = $"{hmd.subjectCode} {hmd.subjectName}"
+            Dim hp = HerbsPresRepository.GetModel(code)
+            If Not hp Is Nothing Then
+                txtSubject.Text = $"{hp.subjectCode} {hp.subjectName}"
             End If
         End If
         ' An empty or Nothing argument keeps the value already set by SetDefaultInfo.
@@ -370,7 +368,7 @@ Public Class herbsRxAddControl
                 ' The result of this call is not used. Equality with the loaded _rx decides
                 ' between None and Update.
                 HerbsRxRepository.GetModel(.Auto)
-                If _rx.IsEqauls(rx) Then
+                If _rx.IsEquals(rx) Then
                     .DataState = DataState.None
                 Else
                     .DataState = DataState.Update
@@ -561,8 +559,8 @@ Public Class herbsRxAddControl
             If rxl.Gagam = "L" Then
                 Return
             Else
-                Dim rx As HerbsRxlModel = pelnodexModComSpread.modComSpread.CellX(Sv, row, 0).Tag
-                If rx Is Nothing Then
+                Dim savedRxl As HerbsRxlModel = pelnodexModComSpread.modComSpread.CellX(Sv, row, 0).Tag
+                If savedRxl Is Nothing Then
                     Sv.RemoveRows(row, 1)
                 Else
                     Sv.Rows(row).Visible = False
@@ -760,7 +758,7 @@ Public Class herbsRxAddControl
         Me._view = view
         SetYmd()
         SetDefaultInfo()
-        ComboUtils.AddPrescription(cmbPrName, _view.Jr.Ymd)
+        ComboUtils.AddPrescribers(cmbPrName, _view.Jr.Ymd)
     End Sub
 
     Public Sub Clear()

@@ -74,12 +74,12 @@ Public Class herbsRxHistoryControl
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     Private Sub spr_ButtonClicked(sender As Object, e As EditorNotifyEventArgs) Handles spr.ButtonClicked
-        Dim r = DirectCast(Sv.Cells(e.Row, 0).Tag, HerbsRxModel)
+        Dim rx = DirectCast(Sv.Cells(e.Row, 0).Tag, HerbsRxModel)
         ' The designer's single starting row has no Tag, so a click on it does nothing.
-        If r Is Nothing Then Exit Sub
+        If rx Is Nothing Then Exit Sub
 
         '이력창 띄우기
-        _history.Show(Me, r.Auto, True)
+        _history.Show(Me, rx.Auto, True)
     End Sub
 
     Public Event Selected(rx As HerbsRxModel)
@@ -123,25 +123,25 @@ Public Class herbsRxHistoryControl
 
         With Sv
             For i = 0 To .RowCount - 1
-                Dim x = rxs(i)
+                Dim rx = rxs(i)
                 ' Takes the first lookup entry for the code. If it is Nothing, the name, category
                 ' and disease cells stay empty through the ?. reads.
-                Dim y = datas(x.Code)(0)
+                Dim hp = datas(rx.Code)(0)
 
                 ' The row's model lives in the Tag of column 0; the button click and double-click
                 ' read it from there.
-                CellX(Sv, i, 0).Tag = x
+                CellX(Sv, i, 0).Tag = rx
 
-                CellX(Sv, i, "일자").Value = sFormat(x.Ymd, "0000-00-00")
-                CellX(Sv, i, "기준코드").Value = x.Code
-                CellX(Sv, i, "명칭").Value = y?.Name
-                CellX(Sv, i, "1일복용").Value = x.Pack
-                CellX(Sv, i, "복용일").Value = x.Chongto
-                CellX(Sv, i, "팩수").Value = x.Packs
-                CellX(Sv, i, "1팩(cc)").Value = x.Packcc
-                CellX(Sv, i, "범주").Value = y?.Category
-                CellX(Sv, i, "질병").Value = y?.Disease
-                CellX(Sv, i, "탕전구분").Value = ConvertHerbsUtils.HerbsRoomGubunToText(x.Gubun)
+                CellX(Sv, i, "일자").Value = sFormat(rx.Ymd, "0000-00-00")
+                CellX(Sv, i, "기준코드").Value = rx.Code
+                CellX(Sv, i, "명칭").Value = hp?.Name
+                CellX(Sv, i, "1일복용").Value = rx.Pack
+                CellX(Sv, i, "복용일").Value = rx.Chongto
+                CellX(Sv, i, "팩수").Value = rx.Packs
+                CellX(Sv, i, "1팩(cc)").Value = rx.Packcc
+                CellX(Sv, i, "범주").Value = hp?.Category
+                CellX(Sv, i, "질병").Value = hp?.Disease
+                CellX(Sv, i, "탕전구분").Value = ConvertHerbsUtils.HerbsRoomGubunToText(rx.Gubun)
             Next
 
         End With

@@ -4,12 +4,12 @@ Imports brariTo.Common
 
 Public Class herbsRxPatientInfoControl
     Friend Sub LoadData(jr As clsCalculateStructure.jrRecord)
-        Dim heSlip = WjData.GetModel(jr.Chart, " * ", Nothing, False)
+        Dim wj = WjData.GetModel(jr.Chart, " * ", Nothing, False)
 
         txtChart.Text = jr.Chart
-        txtSuname.Text = heSlip.suname
-        txtSex.Text = heSlip.sex
-        txtAge.Text = modCommon.AgeCalculate2(jr.Ymd, heSlip.birthday)
+        txtSuname.Text = wj.suname
+        txtSex.Text = wj.sex
+        txtAge.Text = modCommon.AgeCalculate2(jr.Ymd, wj.birthday)
         txtYuhyung.Text = jr.Yuhyung
         txtJinchal.Text = jr.Jinchal
 
