@@ -12,11 +12,11 @@ Public Module Common
     Public Function GetYmdRangeOfBungi(dte As Date) As (String, String)
         ' Holds the last month of the quarter, for example month 8 gives 9, and the range then
         ' starts in month 7.
-        Dim bungi = GetBungi(dte.Month) * 3
-        Dim month = bungi - 2
+        Dim lastMonth = GetBungi(dte.Month) * 3
+        Dim month = lastMonth - 2
         Dim ymd1 = New Date(dte.Year, month, 1)
         ' DaysInMonth gives the true last day, which is 30 for month 9.
-        Dim ymd2 = New Date(dte.Year, bungi, Date.DaysInMonth(dte.Year, bungi))
+        Dim ymd2 = New Date(dte.Year, lastMonth, Date.DaysInMonth(dte.Year, lastMonth))
         Return (String.Format("{0:yyyyMMdd}", ymd1), String.Format("{0:yyyyMMdd}", ymd2))
     End Function
 

@@ -7,7 +7,7 @@ Public Class HerbsRxListController
 
     Private _sYmd As String
     Private _eYmd As String
-    Private _sendState As String
+    Private _state As String
 
     Public Sub New(view As IHerbsRxList, mUsrR As pelnodexVarSetup.clsVarSetup.userRecord, callPlace As CallPlace)
         _view = view
@@ -25,13 +25,13 @@ Public Class HerbsRxListController
     ''' Nothing.
     ''' </summary>
     Public Sub LoadList()
-        LoadList(_sYmd, _eYmd, _sendState)
+        LoadList(_sYmd, _eYmd, _state)
     End Sub
 
-    Public Sub LoadList(sYmd As String, eYmd As String, sendState As String)
+    Public Sub LoadList(sYmd As String, eYmd As String, state As String)
         _sYmd = sYmd
         _eYmd = eYmd
-        _sendState = sendState
+        _state = state
 
         Dim rxsAndWjs As New List(Of (herbsRx As HerbsRxModel, wj As WjModel))
         Dim rxs = GetRxsByRange()
@@ -55,7 +55,7 @@ Public Class HerbsRxListController
 
         ' Send = "1" means reported and Chk = "1" means processed; any other state value leaves
         ' the list unfiltered.
-        Select Case _sendState
+        Select Case _state
             Case "미보고"
                 rxs = rxs.FindAll(Function(x) x.Send <> "1")
             Case "보고"
@@ -70,14 +70,14 @@ Public Class HerbsRxListController
     End Function
 
     Private Function UpdateSend(rxAuto As Long, send As String)
-        Dim e As Object = modCommon.DllRef("pelnodexHiraEFormIntf.dll", "clsHiraEFormHerbs")
+        Dim myHira As Object = modCommon.DllRef("pelnodexHiraEFormIntf.dll", "clsHiraEFormHerbs")
 
         Dim isSuccessToSend As Boolean
 
         If send = "1" Then
-            isSuccessToSend = e.herbsSubmit(rxAuto)
+            isSuccessToSend = myHira.herbsSubmit(rxAuto)
         Else
-            isSuccessToSend = e.herbsCancel(rxAuto)
+            isSuccessToSend = myHira.herbsCancel(rxAuto)
         End If
 
         ' The database is updated only after the insurer form call succeeds, so a failed submit or
@@ -129,7 +129,7 @@ Public Class HerbsRxListController
 
     Friend Sub Print(rx As HerbsRxModel)
         With New clsHerbs()
-            ' Gubun "01" and "02" share the same print; any other value prints nothing.
+            ' Gubun "01" and "02" share the public print and "03" prints the pharmacy form; any other value prints nothing.
             Select Case rx.Gubun
                 Case "01"
                     .PrintRxPub(rx.Auto)
@@ -149,7 +149,7 @@ Public Class HerbsRxListController
             Dim fTitle As String = $"< 첩 약 처 방 리 스 트 >"
             ' The header shows the stored range and state, so it matches the last loaded list.
             Dim fCondition As String = $"기간 : {sFormat(_sYmd, "0000-00-00")} ~ {sFormat(_eYmd, "0000-00-00")}"
-            Dim fCondition2 As String = $"조회구분 : {_sendState}"
+            Dim fCondition2 As String = $"조회구분 : {_state}"
             Dim fPage As String = $"/p Page"
 
             clsSpreadPrint.EasyPrint(sv.FpSpread, .ActiveSheetIndex, fTitle, fCondition, fCondition2, fPage, 0, 1, 1, False, False)

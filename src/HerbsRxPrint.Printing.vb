@@ -71,19 +71,19 @@ Partial Public Class HerbsRxPrint
         Dim jumin = wj.jumin
         ' The first 7 characters are read as a number, and the pattern puts back any leading zero:
         ' "0501013" becomes "050101-3******".
-        Dim juminrear = (Val(Left(jumin, 7))).ToString("000000-0******")
-        _editor.SetValue("v주민등록번호", juminrear)
+        Dim maskedJumin = (Val(Left(jumin, 7))).ToString("000000-0******")
+        _editor.SetValue("v주민등록번호", maskedJumin)
 
 
         Dim 조제기관명 As String
         Dim 조제기관기호 As String
         Dim 조제전화번호 As String
         Dim 조제소재지 As String
-        Dim rr As pelnodexVarSetup.clsVarSetup.KwaSuRec = pelnodexModCommon.modCommon.WKSREC(CInt(Val(rx.Saup)))
+        Dim kwasu As pelnodexVarSetup.clsVarSetup.KwaSuRec = pelnodexModCommon.modCommon.WKSREC(CInt(Val(rx.Saup)))
         _editor.SetValue("v요양기관기호", rx.Yoyangkiho)
-        _editor.SetValue("v명칭", rr.SangHo)
-        _editor.SetValue("v전화번호", rr.TelNo)
-        _editor.SetValue("vFAX", rr.FaxNo)
+        _editor.SetValue("v명칭", kwasu.SangHo)
+        _editor.SetValue("v전화번호", kwasu.TelNo)
+        _editor.SetValue("vFAX", kwasu.FaxNo)
         _editor.SetValue("v질병분류기호", rx.Skcode)
         _editor.SetValue("v의료인성명", rx.Pr_name)
         _editor.SetValue("v면허종류", rx.Pr_doctype)
@@ -97,16 +97,16 @@ Partial Public Class HerbsRxPrint
         ' Any Gubun other than "01" or "02" leaves all four dispensing fields blank.
         Select Case rx.Gubun
             Case "01"
-                조제기관명 = rr.SangHo
+                조제기관명 = kwasu.SangHo
                 조제기관기호 = rx.Yoyangkiho
-                조제전화번호 = rr.TelNo
-                조제소재지 = rr.Address
+                조제전화번호 = kwasu.TelNo
+                조제소재지 = kwasu.Address
             Case "02"
-                Dim rmm = pelnodexModCommon.HerbsRoomRepository.GetModelByYoyangKiho(rx.Pub_yoyangkiho)
+                Dim room = pelnodexModCommon.HerbsRoomRepository.GetModelByYoyangKiho(rx.Pub_yoyangkiho)
                 조제기관명 = rx.Pub_name
                 조제기관기호 = rx.Pub_yoyangkiho
-                조제전화번호 = rmm?.Pub_Tel
-                조제소재지 = rmm?.Pub_Location
+                조제전화번호 = room?.Pub_Tel
+                조제소재지 = room?.Pub_Location
         End Select
 
         _editor.SetValue("v조제기관명", 조제기관명)

@@ -104,7 +104,6 @@ Partial Public Class HerbsRxPubPrint
             CellX(Sv, rr, cm.Origin.Col).Value = Nothing
         Next
 
-        r = r
         For Each rxl In rxls
             Dim name As String = HerbsMedRepository.GetSungbunName(rxl.Sungbun)
             CellX(Sv, r, cm.Name.Col).Value = name
@@ -162,7 +161,7 @@ Partial Public Class HerbsRxPubPrint
         rx.yUsage = "매"
         rx.yAnytime = "식후"
         rx.yHour = 0
-        rx.yMinute = LINECOUNT
+        rx.yMinute = 30
         If Trim(rx.Yongbup) <> "" Then
             Dim sps As String() = Split(rx.Yongbup, vbTab)
             If sps.Count = 4 Then
@@ -176,20 +175,20 @@ Partial Public Class HerbsRxPubPrint
 
     Public Sub SetData(rx As HerbsRxModel)
         _rx = rx
-        Dim chart = WjData.GetModel(rx.Chart, $"wj_csuname, {Decryptsql("wj_jumin", "wj_jumin")}", Nothing, False)
+        Dim wj = WjData.GetModel(rx.Chart, $"wj_csuname, {Decryptsql("wj_jumin", "wj_jumin")}", Nothing, False)
         Dim gubun = If(Trim(rx.Gubun) = "03", "[약국]", If(Trim(rx.Gubun) = "02", "[공동이용탕전실]", "[자체탕전]"))
         Dim sign = clsKicho.getDoctorSign(clsCalcModule.getJinhcalFromJrAuto(rx.Saup, rx.Ymd, rx.Jrauto, True), rx.Ymd)
         If sign IsNot Nothing Then
             AddImageOnSpread(FpSpread1, sign, 100, 54, 430, 190)
         End If
 
-        Me._editor.SetValue("v타이틀", $"{gubun}")
+        Me._editor.SetValue("v타이틀", gubun)
         Me._editor.SetValue("v연번호", $"{rx.Ymd}-{rx.Num:00000}")
 
-        Me._editor.SetValue("v성명", chart.csuname)
+        Me._editor.SetValue("v성명", wj.csuname)
         ' Val drops leading zeros and the format restores them. "9001011" gives "900101-1******",
         ' and "0001013" gives 1013, then "000101-3******".
-        Dim jumin = Val(Left(chart.jumin, 7)).ToString("000000-0******")
+        Dim jumin = Val(Left(wj.jumin, 7)).ToString("000000-0******")
         Me._editor.SetValue("v주민등록번호", jumin)
 
         Dim kwasu = WKSREC(Val(rx.Saup))
@@ -223,7 +222,7 @@ Partial Public Class HerbsRxPubPrint
         ' otherwise.
         If Trim(rx.Gubun) = "02" Then
             ' If no room matches, pub is Nothing and the phone cell gets Nothing.
-            Dim pub As HerbsRoomModel = If(Trim(rx.Gubun) = "02", HerbsRoomRepository.GetModelByYoyangKiho(rx.Pub_yoyangkiho), Nothing)
+            Dim pub As HerbsRoomModel = HerbsRoomRepository.GetModelByYoyangKiho(rx.Pub_yoyangkiho)
             Me._editor.SetValue("v공동기관명", rx.Pub_name)
             Me._editor.SetValue("v공동기관기호", rx.Pub_yoyangkiho)
             Me._editor.SetValue("v공동전화번호", pub?.Pub_Tel)
@@ -271,8 +270,8 @@ Partial Public Class HerbsRxPubPrint
 
         ' Each page refills the herb rows on the same sheet before printing, so the header fields
         ' repeat on every page.
-        For Each pages In Me._pages
-            InputLinesByRxls(pages)
+        For Each page In Me._pages
+            InputLinesByRxls(page)
             Me.FpSpread1.SafePrint(FpSpread1, 0)
         Next
     End Sub

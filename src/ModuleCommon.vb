@@ -85,8 +85,8 @@ Public Class clsHerbs
     End Sub
     Public Sub PrintRx(rx As HerbsRxModel)
         ' Using disposes the print object even when printing throws.
-        Using ctlr = New HerbsRxPrint(rx)
-            ctlr.Print()
+        Using rxPrint = New HerbsRxPrint(rx)
+            rxPrint.Print()
         End Using
     End Sub
 
@@ -96,15 +96,15 @@ Public Class clsHerbs
         PrintRxPub(rx)
     End Sub
     Public Sub PrintRxPub(rx As HerbsRxModel)
-        Using ctlr = New HerbsRxPubPrint(rx, False)
-            ctlr.Print()
+        Using rxPrint = New HerbsRxPubPrint(rx, False)
+            rxPrint.Print()
         End Using
     End Sub
 
     Public Sub PrintRxPharm(rxAuto As Long)
         Dim rx = HerbsRxRepository.GetModelWithRxl(rxAuto)
-        Using ctlr = New HerbsRxPubPrint(rx, True)
-            ctlr.Print()
+        Using rxPrint = New HerbsRxPubPrint(rx, True)
+            rxPrint.Print()
         End Using
     End Sub
 

@@ -66,7 +66,7 @@ Public Class frmHerbsRxList
         Return Sv.Cells(row, 0).Tag
     End Function
 
-    Private Sub CheckAll(setting As Boolean)
+    Private Sub CheckSelectedRows(setting As Boolean)
         For i As Integer = 0 To Sv.RowCount - 1
             ' Only rows selected in the active column are changed, not every row.
             If Sv.IsSelected(i, Sv.ActiveColumnIndex) Then
@@ -121,7 +121,7 @@ Public Class frmHerbsRxList
         Me.Close()
     End Sub
 
-    Private Sub RadioGroup1_Properties_EditValueChanged(sender As Object, e As EventArgs) Handles rgState.Properties.EditValueChanged, rgChk.Properties.EditValueChanged
+    Private Sub rgStateAndChk_EditValueChanged(sender As Object, e As EventArgs) Handles rgState.Properties.EditValueChanged, rgChk.Properties.EditValueChanged
         ' _isLoaded is set only after InitializeComponent, so the designer's initial EditValue
         ' does not trigger a search before a controller is attached.
         If Not _isLoaded Then
@@ -131,7 +131,7 @@ Public Class frmHerbsRxList
         btnSearch.PerformClick()
     End Sub
 
-    Private Sub FpSpread1_ButtonClicked(sender As Object, e As FarPoint.Win.Spread.EditorNotifyEventArgs) Handles spr.ButtonClicked
+    Private Sub spr_ButtonClicked(sender As Object, e As FarPoint.Win.Spread.EditorNotifyEventArgs) Handles spr.ButtonClicked
         '전송
         If e.Column = Sv.Columns("전송").Index Then
             Dim rx = GetRxByRow(e.Row)
@@ -166,7 +166,7 @@ Public Class frmHerbsRxList
         Dim rxs = GetSelectedRxs()
         _cont.PrintAll(rxs)
 
-        ' The list is reloaded after printing whatever PrintAll returns.
+        ' The list is reloaded after printing.
         _cont.LoadList()
     End Sub
 
@@ -175,11 +175,11 @@ Public Class frmHerbsRxList
     End Sub
 
     Private Sub bBtn선택_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn선택.ItemClick
-        CheckAll(True)
+        CheckSelectedRows(True)
     End Sub
 
     Private Sub bBtn선택취소_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn선택취소.ItemClick
-        CheckAll(False)
+        CheckSelectedRows(False)
     End Sub
 
     Private Sub bBtn표준진단체크리스트_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bBtn표준진단체크리스트.ItemClick
@@ -190,19 +190,19 @@ Public Class frmHerbsRxList
         ' Rows with no model in their tag are skipped.
         If rx IsNot Nothing Then
 
-            Dim r = WjData.GetModel(rx.Chart, $"wj_csuname, {Decryptsql("wj_jumin", "wj_jumin")}", Nothing, False)
+            Dim wj = WjData.GetModel(rx.Chart, $"wj_csuname, {Decryptsql("wj_jumin", "wj_jumin")}", Nothing, False)
 
-            Dim key As String = WSREC.MisDir & rx.Saup
+            Dim db As String = WSREC.MisDir & rx.Saup
 
             ' The table is per month, named "jr" plus the first six characters of Ymd. For
             ' example, Ymd "20221027" gives "jr202210".
             Dim tableName As String = "jr" & Strings.Left(rx.Ymd, 6)
 
-            Dim r2 = JrData.GetModel(key, tableName, "*",
+            Dim jr = JrData.GetModel(db, tableName, "*",
                                    " AND jr_auto = " & rx.Jrauto &
                                    " AND jr_dc <> '1' LIMIT 1 ")
 
-            Common.herbsSelectLink("BZ00000024", WKSREC(rx.Saup).Yoyangno, r.jumin, rx.Ymd, r.csuname, r2.Jinchal)
+            Common.herbsSelectLink("BZ00000024", WKSREC(rx.Saup).Yoyangno, wj.jumin, rx.Ymd, wj.csuname, jr.Jinchal)
         End If
     End Sub
 
