@@ -38,9 +38,9 @@ Public Class herbsCdAddControl
     ''' <summary>
     ''' 읽기전용 변경. (true:읽기전용, false:입력가능)
     ''' </summary>
-    ''' <param name="bool"></param>
-    Private Sub SetReadOnlyCode(bool As Boolean)
-        txtCode.ReadOnly = bool
+    ''' <param name="isReadOnly"></param>
+    Private Sub SetReadOnlyCode(isReadOnly As Boolean)
+        txtCode.ReadOnly = isReadOnly
     End Sub
 
     Private Sub LoadCommonData(category As String, disease As String, code As String, name As String, subjectCode As String, subjectName As String)
@@ -439,7 +439,7 @@ Public Class herbsCdAddControl
             .subjectCode = subjectCode,
             .subjectName = subjectName,
             .Disease = txtDisease.Text?.Trim,
-            .Chongto = Val(packInfo.Chongto),
+            .Chongto = packInfo.Chongto,
             .Jungji = dteJungji.Text?.Replace("-", "")?.Trim
         }
 

@@ -11,16 +11,16 @@ Public Class herbsPresList
 
     Private Sub sprBase_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprBase.CellDoubleClick
         If e.ColumnHeader Then Exit Sub
-        Dim obj = CellX(Sv, e.Row, 0).Tag
+        Dim rowTag = CellX(Sv, e.Row, 0).Tag
 
         ' A row with no tag gives Nothing here, which If treats as False. Only an exact
         ' HerbsPresModel type raises Selected.
-        If (obj?.GetType() = GetType(HerbsPresModel)) Then
-            RaiseEvent Selected(CType(obj, HerbsPresModel))
+        If (rowTag?.GetType() = GetType(HerbsPresModel)) Then
+            RaiseEvent Selected(CType(rowTag, HerbsPresModel))
         End If
     End Sub
 
-    Private Sub HerbsPresSearchControl2_Searched(search As HerbsPresSearchDTO) Handles searchBase.Searched
+    Private Sub searchBase_Searched(search As HerbsPresSearchDTO) Handles searchBase.Searched
         Me.LoadList(search)
     End Sub
 

@@ -121,8 +121,7 @@ ORDER BY hc_ycode, hmb_medname"
         Using rd = MyReader(myCon, sql, WSREC.DBDir)
             Dim ret As New List(Of pelnodexModCommon.HerbsMedBasisModel)
             While rd.Read
-                Dim model = New pelnodexModCommon.HerbsMedBasisModel(rd)
-                ret.Add(model)
+                ret.Add(New pelnodexModCommon.HerbsMedBasisModel(rd))
             End While
             Return ret
         End Using
