@@ -29,7 +29,7 @@ Public Class HerbsCalcController
     ''' <summary>
     ''' Each row is addressed by its YCode and Symd.
     ''' </summary>
-    Friend Function Delete(hcs As IEnumerable(Of HerbsCalcModel))
+    Friend Function Delete(hcs As IEnumerable(Of HerbsCalcModel)) As Boolean
         For Each hc In hcs
             HerbsCalcRepository.Delete(hc.YCode, hc.Symd, mUsrR.ID)
         Next

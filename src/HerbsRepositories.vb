@@ -191,7 +191,7 @@ Namespace Global.pelnodexModCommon
         End Function
 
         ''' <summary>The codes with purchases, among the given codes only when codes are given.</summary>
-        Public Shared Function GetYodes(yCodes As IEnumerable(Of String)) As List(Of String)
+        Public Shared Function GetYCodes(yCodes As IEnumerable(Of String)) As List(Of String)
             Return Distinct("hi_ycode", yCodes)
         End Function
 

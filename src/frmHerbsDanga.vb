@@ -67,7 +67,7 @@ Public Class frmHerbsDanga
   End Sub
 #End Region
 
-  Private Sub frmHerbs_Load(sender As Object, e As EventArgs) Handles Me.Load
+  Private Sub frmHerbsDanga_Load(sender As Object, e As EventArgs) Handles Me.Load
     cont.Display()
 
     Me.isLoaded = True

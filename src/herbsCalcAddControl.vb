@@ -24,10 +24,10 @@ Public Class herbsCalcAddControl
         Dim result = New List(Of HcSaveInfo)
 
         For idx = 0 To SvCalc.GetLastNonEmptyRow(NonEmptyItemFlag.Data)
-            Dim deleted As HerbsCalcModel = GetPrevHc(idx)
+            Dim prevHc As HerbsCalcModel = GetPrevHc(idx)
             ' A row counts as deleted only if it was loaded with a model in its Tag and has since
             ' been hidden by Delete.
-            Dim bDel As Boolean = (deleted IsNot Nothing AndAlso Not SvCalc.Rows(idx).Visible)
+            Dim bDel As Boolean = (prevHc IsNot Nothing AndAlso Not SvCalc.Rows(idx).Visible)
 
             Dim hc As HerbsCalcModel = GetHc(idx)
             ' Rows without a start date are skipped entirely, even when hidden, so they are never
@@ -41,7 +41,7 @@ Public Class herbsCalcAddControl
 
                 ' A row is saved when it is new, or when it differs from the model it was loaded
                 ' with.
-                Dim isChanged As Boolean = (deleted Is Nothing OrElse Not hc.IsEquals(deleted))
+                Dim isChanged As Boolean = (prevHc Is Nothing OrElse Not hc.IsEquals(prevHc))
                 result.Add(New HcSaveInfo With {.Row = idx, .IsDeleted = bDel, .IsChanged = isChanged, .Hc = hc})
             End If
         Next
@@ -96,7 +96,7 @@ Public Class herbsCalcAddControl
     Private Function ValidDateParse(ByVal saveDatas As List(Of HcSaveInfo)) As Boolean
         For Each dataInfo In saveDatas
             ' Row numbers in messages are 1-based.
-            Dim rowDisp As Func(Of Integer) = Function() CType(dataInfo.Row + 1, Integer)
+            Dim rowDisp As Func(Of Integer) = Function() dataInfo.Row + 1
             Dim dataToSave As HerbsCalcModel = dataInfo.Hc
             Dim dateSym As Date, dateEym As Date
 
@@ -219,11 +219,11 @@ Public Class herbsCalcAddControl
             Case Keys.Delete
                 If SvCalc.RowCount = 0 Then Return
 
-                Dim Sorghc As HerbsCalcModel = GetPrevHc(rowActive)
+                Dim prevHc As HerbsCalcModel = GetPrevHc(rowActive)
 
                 ' A row loaded from storage is only hidden, so GetDatas can still report it for
                 ' deletion. A row that was never saved is removed outright.
-                If Not String.IsNullOrWhiteSpace(Sorghc?.YCode) Then
+                If Not String.IsNullOrWhiteSpace(prevHc?.YCode) Then
                     SvCalc.Rows(rowActive).Visible = False
                     SvCalc.MoveNextRow()
                 Else

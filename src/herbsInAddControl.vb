@@ -50,24 +50,24 @@ Public Class herbsInAddControl
     End Sub
 
     Private Function IsValidForSaving(saveDatas As List(Of HiSaveInfo)) As Boolean
-        For Each p In saveDatas
-            Dim d = p.Hi
+        For Each info In saveDatas
+            Dim hi = info.Hi
             ' Row numbers in messages are one-based.
-            Dim txt = Function() String.Format("{0}번째 줄", p.Row + 1)
+            Dim txt = Function() String.Format("{0}번째 줄", info.Row + 1)
 
-            If d.Ymd = "" Then
+            If hi.Ymd = "" Then
                 modCommon.Msg(String.Format("{0} 일자를 입력하세요.!!", txt()), MessageBoxButtons.OK, 1, "")
                 Return False
             End If
 
-            If d.Amount = 0 Then
+            If hi.Amount = 0 Then
                 modCommon.Msg(String.Format("{0} 용량을 입력하세요.!!", txt()), MessageBoxButtons.OK, 1, "")
                 Return False
             End If
 
             ' A zero amount asks for confirmation, while a missing date or quantity blocks the
             ' save outright. Checking stops at the first failing row.
-            If d.Kumak = 0 AndAlso modCommon.Msg(String.Format("{0} 금액이 입력되지 않았습니다.!! 그래도 진행하시겠습니까?", txt()), MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then
+            If hi.Kumak = 0 AndAlso modCommon.Msg(String.Format("{0} 금액이 입력되지 않았습니다.!! 그래도 진행하시겠습니까?", txt()), MessageBoxButtons.YesNo, 2, "") = DialogResult.No Then
                 Return False
             End If
         Next

@@ -123,8 +123,8 @@ Public Class herbsInCodeHistoryControl
 
         ' Quarter times 3 gives the quarter's last month, so the date always falls inside the
         ' chosen quarter. For example, quarter 2 of 2023 gives June 1, 2023.
-        Dim sDte = Common.GetYmdRangeOfBungi(New Date(CInt(seYear.Value), CInt(seBungi.Value * 3), 1))
-        LoadData(_loadInfo.YCode, sDte.Item1)
+        Dim bungiRange = Common.GetYmdRangeOfBungi(New Date(CInt(seYear.Value), CInt(seBungi.Value * 3), 1))
+        LoadData(_loadInfo.YCode, bungiRange.Item1)
     End Sub
 
 End Class

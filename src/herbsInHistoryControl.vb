@@ -69,7 +69,7 @@ Public Class herbsInHistoryControl
         LoadCode(Nothing)
     End Sub
     Private Sub LoadCode(searchedYCodes As IEnumerable(Of String))
-        Dim dict = HerbsMedBasisRepository.GetNameDict(HerbsInRepository.GetYodes(searchedYCodes))
+        Dim dict = HerbsMedBasisRepository.GetNameDict(HerbsInRepository.GetYCodes(searchedYCodes))
         ' Rows are written in this dictionary's enumeration order, built from the name-sorted
         ' sequence.
         Dim sortedList = (From x In dict Order By x.Value Select x).ToDictionary(Function(x) x.Key, Function(x) x.Value)
@@ -102,7 +102,7 @@ Public Class herbsInHistoryControl
         Next
     End Sub
 
-    Private Sub spr_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprBungi.CellDoubleClick
+    Private Sub sprBungi_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprBungi.CellDoubleClick
         If e.ColumnHeader Then Exit Sub
         ' Only one argument is ever set, a date here and a code below, so the host can tell which
         ' list fired.

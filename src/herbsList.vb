@@ -27,27 +27,27 @@ Public Class herbsList
         Return DirectCast(sv.Cells(row, 0).Tag, HerbsMedBasisModel)
    End Function
 
-   Private Sub sprBase_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles spr.CellDoubleClick
+   Private Sub spr_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles spr.CellDoubleClick
       If e.ColumnHeader Then Exit Sub
-      Dim o As HerbsMedBasisModel = GetHbmFromSpread(Sv, e.Row)
+      Dim hmb As HerbsMedBasisModel = GetHbmFromSpread(Sv, e.Row)
       If UCase(Me.ParentForm.Name) = "FRMHERBSSEARCH" Then
-            If Trim(Trim(CellX(Sv, e.Row, "단가시작일자").Value)) = "" Then
+            If Trim(CellX(Sv, e.Row, "단가시작일자").Value) = "" Then
                 If MsgBox("단가가 등록되지 않은 약재입니다.!!단가를 등록하시겠습니까?", MsgBoxStyle.YesNo, "샘 플 회 사 (주)") = vbYes Then
-                    herbsDangaInput(e.Row, o)
+                    herbsDangaInput(e.Row, hmb)
                 End If
             End If
         End If
         ' Raised even when the sheet is empty, with Nothing.
-        RaiseEvent DataSelected(o)
+        RaiseEvent DataSelected(hmb)
    End Sub
 
    Private Sub spr_TopChange(sender As Object, e As TopChangeEventArgs) Handles spr.TopChange
         ' spr.ActiveSheet.RowCount 가 화면상에 나타낸 행수이다.
         ' spr.GetViewportBottomRow(0) 가 화면상에 출력된 마지막 행 번호이다.
         ' 행번호는 0부터 세므로, 행번호 + 1 이 행수와 일치하면 스크롤바가 제일 하단에 도달한 것으로 본다.
-        Dim c As Integer = spr.GetViewportBottomRow(0)
-        ' c > 0 keeps an empty sheet from triggering a load.
-        If c > 0 AndAlso spr.Sheets(0).RowCount = c + 1 Then
+        Dim bottomRow As Integer = spr.GetViewportBottomRow(0)
+        ' bottomRow > 0 keeps an empty sheet from triggering a load.
+        If bottomRow > 0 AndAlso spr.Sheets(0).RowCount = bottomRow + 1 Then
             DisplayHerbsBaseTopChanged()
         End If
     End Sub
@@ -175,12 +175,12 @@ Public Class herbsList
 
     Private Function herbsDangaInput(ByVal Row As Integer, ByRef hmb As HerbsMedBasisModel) As Boolean
         herbsDangaShow(hmb)
-        Dim HClc As HerbsCalcModel = HerbsCalcRepository.GetLastHerbsCalc(hmb.Ycode)
+        Dim calc As HerbsCalcModel = HerbsCalcRepository.GetLastHerbsCalc(hmb.Ycode)
         ' Returns False and leaves the cells unchanged when no price was saved.
-        If HClc Is Nothing OrElse Trim(HClc.YCode) = "" Then Return False
-        CellX(Sv, Row, "단가시작일자").Value = sFormat(HClc.Symd, "0000-00-00")
-        CellX(Sv, Row, "단가종료일자").Value = sFormat(HClc.Eymd, "0000-00-00")
-        CellX(Sv, Row, "단가(g)").Value = HClc.Danga
+        If calc Is Nothing OrElse Trim(calc.YCode) = "" Then Return False
+        CellX(Sv, Row, "단가시작일자").Value = sFormat(calc.Symd, "0000-00-00")
+        CellX(Sv, Row, "단가종료일자").Value = sFormat(calc.Eymd, "0000-00-00")
+        CellX(Sv, Row, "단가(g)").Value = calc.Danga
         Return True
    End Function
 End Class

@@ -16,8 +16,8 @@ Public Class herbsSearchControl
     End Sub
 
     Private Sub AddComboEditOfSearch()
-        For Each buySearch In [Enum].GetValues(GetType(HerbsSearchKind))
-            Me.cmbSearch.Properties.Items.Add(buySearch)
+        For Each kind In [Enum].GetValues(GetType(HerbsSearchKind))
+            Me.cmbSearch.Properties.Items.Add(kind)
         Next
 
         Me.cmbSearch.EditValue = HerbsSearchKind.명칭
@@ -25,11 +25,11 @@ Public Class herbsSearchControl
     End Sub
 
     Private Sub AddLookupEditOfSite()
-        Dim beans = HerbsMedBasisRepository.GetSites()
+        Dim sites = HerbsMedBasisRepository.GetSites()
         Me.luEditSiteBase.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Code", "코드", 120))
         Me.luEditSiteBase.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("Name", "명칭", 500))
         Me.luEditSiteBase.Properties.ValueMember = "Code"
-        Me.luEditSiteBase.Properties.DataSource = beans
+        Me.luEditSiteBase.Properties.DataSource = sites
     End Sub
 
 #Region "Searched Event"
@@ -78,13 +78,13 @@ Public Class herbsSearchControl
         RaiseEvent Searched(GetSearchDTO())
     End Sub
 
-    Private Sub txtSearchBase_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSearch.KeyDown
+    Private Sub txtSearch_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSearch.KeyDown
         If e.KeyCode = Keys.Enter Then
             RaiseEvent Searched(GetSearchDTO())
         End If
     End Sub
 
-    Private Sub txtSearchBase_Enter(sender As Object, e As EventArgs) Handles txtSearch.Enter
+    Private Sub txtSearch_Enter(sender As Object, e As EventArgs) Handles txtSearch.Enter
         ' The input mode is chosen only when the box gains focus, so changing the search kind
         ' while typing keeps the old mode until focus re-enters.
         If Me.cmbSearch.EditValue = HerbsSearchKind.명칭 Then
