@@ -18,7 +18,6 @@ Partial Public Class HerbsRxPrint
         Dim c한약재명칭 As Integer = _editor.GetCol("v한약재명칭")
         Dim c한약재코드 As Integer = _editor.GetCol("v한약재코드")
         Dim c원산지 As Integer = _editor.GetCol("v원산지")
-        Dim c본인부담률 As Integer = _editor.GetCol("v본인부담률")
 
         Dim row As Integer
         ' All 30 rows are cleared first so a shorter last page doesn't show herbs left over from
